@@ -1,0 +1,10 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Friend Class Form16
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	'Required by the Windows Form Designer
+	Private components As System.ComponentModel.IContainer
+	Public ToolTip1 As System.Windows.Forms.ToolTip
+#End Region
+	Dim IsInitializing As Boolean
+End Class
