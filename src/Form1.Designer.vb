@@ -1,6 +1,92 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 #Region "Из конструктора форм Windows "
+    <System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
+        MyBase.New()
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+    End Sub
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)
+        If Disposing Then
+            If Not components Is Nothing Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(Disposing)
+    End Sub
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+    Public ToolTip1 As System.Windows.Forms.ToolTip
+    Public WithEvents Check12 As System.Windows.Forms.CheckBox
+    Public WithEvents Check14 As System.Windows.Forms.CheckBox
+    Public WithEvents Command1 As System.Windows.Forms.Button
+    Public WithEvents Command11 As System.Windows.Forms.Button
+    Public WithEvents Command12 As System.Windows.Forms.Button
+    Public WithEvents Command14 As System.Windows.Forms.Button
+    Public WithEvents Command15 As System.Windows.Forms.Button
+    Public WithEvents Command18 As System.Windows.Forms.Button
+    Public WithEvents Command19 As System.Windows.Forms.Button
+    Public WithEvents Command2 As System.Windows.Forms.Button
+    Public WithEvents Command20 As System.Windows.Forms.Button
+    Public WithEvents Command21 As System.Windows.Forms.Button
+    Public WithEvents Command24 As System.Windows.Forms.Button
+    Public WithEvents Command29 As System.Windows.Forms.Button
+    Public WithEvents Command3 As System.Windows.Forms.Button
+    Public WithEvents Command41 As System.Windows.Forms.Button
+    Public WithEvents Command42 As System.Windows.Forms.Button
+    Public WithEvents Command43 As System.Windows.Forms.Button
+    Public WithEvents Command44 As System.Windows.Forms.Button
+    Public WithEvents Command48 As System.Windows.Forms.Button
+    Public WithEvents Command49 As System.Windows.Forms.Button
+    Public WithEvents Command50 As System.Windows.Forms.Button
+    Public WithEvents Command8 As System.Windows.Forms.Button
+    Public WithEvents Command9 As System.Windows.Forms.Button
+    Public WithEvents Frame1 As System.Windows.Forms.GroupBox
+    Public WithEvents Frame4 As System.Windows.Forms.GroupBox
+    Public WithEvents Frame7 As System.Windows.Forms.GroupBox
+    Public WithEvents Frame8 As System.Windows.Forms.GroupBox
+    Public WithEvents Label11 As System.Windows.Forms.Label
+    Public WithEvents Label12 As System.Windows.Forms.Label
+    Public WithEvents Label13 As System.Windows.Forms.Label
+    Public WithEvents Label14 As System.Windows.Forms.Label
+    Public WithEvents Label15 As System.Windows.Forms.Label
+    Public WithEvents Label19 As System.Windows.Forms.Label
+    Public WithEvents Label32 As System.Windows.Forms.Label
+    Public WithEvents Label33 As System.Windows.Forms.Label
+    Public WithEvents Label34 As System.Windows.Forms.Label
+    Public WithEvents Label35 As System.Windows.Forms.Label
+    Public WithEvents Label36 As System.Windows.Forms.Label
+    Public WithEvents Label37 As System.Windows.Forms.Label
+    Public WithEvents Label38 As System.Windows.Forms.Label
+    Public WithEvents Label39 As System.Windows.Forms.Label
+    Public WithEvents Label40 As System.Windows.Forms.Label
+    Public WithEvents Label41 As System.Windows.Forms.Label
+    Public WithEvents Label42 As System.Windows.Forms.Label
+    Public WithEvents Label43 As System.Windows.Forms.Label
+    Public WithEvents Label44 As System.Windows.Forms.Label
+    Public WithEvents Label45 As System.Windows.Forms.Label
+    Public WithEvents Label46 As System.Windows.Forms.Label
+    Public WithEvents Label47 As System.Windows.Forms.Label
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Public WithEvents Line1 As System.Windows.Forms.Label
+    Public WithEvents Line2 As System.Windows.Forms.Label
+    Public WithEvents Line4 As System.Windows.Forms.Label
+    Public WithEvents Line5 As System.Windows.Forms.Label
+    Public WithEvents Line6 As System.Windows.Forms.Label
+    Public WithEvents Line7 As System.Windows.Forms.Label
+    Public WithEvents Option3 As System.Windows.Forms.RadioButton
+    Public WithEvents Option4 As System.Windows.Forms.RadioButton
+    Public WithEvents Text18 As System.Windows.Forms.TextBox
+    Public WithEvents Text19 As System.Windows.Forms.TextBox
+    Public WithEvents Text21 As System.Windows.Forms.TextBox
+    Public WithEvents Text30 As System.Windows.Forms.TextBox
+    Public WithEvents Text31 As System.Windows.Forms.TextBox
+    Public WithEvents Text33 As System.Windows.Forms.TextBox
+    Public WithEvents Text4 As System.Windows.Forms.TextBox
+    Public WithEvents Text6 As System.Windows.Forms.TextBox
 
     Public WithEvents Command17 As System.Windows.Forms.Button
     Public WithEvents Text17 As System.Windows.Forms.TextBox

@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-Friend Class Form10
+Partial Friend Class Form10
 	Inherits System.Windows.Forms.Form
 	Dim IsInitializing As Boolean = False
 	Private Sub Check23_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check23.CheckStateChanged

@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 Imports VB = Microsoft.VisualBasic
 Imports Microsoft.VisualBasic.Compatibility
-Friend Class Form11
+Partial Friend Class Form11
 	Inherits System.Windows.Forms.Form
 	
 	''' <summary>

@@ -4,7 +4,7 @@ Option Explicit On
 ''' Input form for a wooden house. The Text1 boxes hold the dimensions, and each Auto box fills one
 ''' of them with a fixed default.
 ''' </summary>
-Friend Class Form13
+Partial Friend Class Form13
 	Inherits System.Windows.Forms.Form
 	'------------------------------------------------------------------10.2018
 	'Fm13 ДЕРЕВЯННЫЙ ДОМ

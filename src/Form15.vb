@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 Imports Microsoft.VisualBasic.Compatibility
-Friend Class Form15
+Partial Friend Class Form15
 	Inherits System.Windows.Forms.Form
 	''' <summary>
 	''' Stays False until the window is first activated, so change events raised while the controls

@@ -2,7 +2,7 @@ Option Compare Text
 Option Strict Off
 Option Explicit On
 
-Friend Class Form3
+Partial Friend Class Form3
 	Inherits System.Windows.Forms.Form
 
 	Private IsInitializing As Boolean = False
