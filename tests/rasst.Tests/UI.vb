@@ -33,3 +33,29 @@ Friend Module UI
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 End Module
+
+' Answers every message box that the action shows with the given button, as a user would, and
+' returns the title and text of each.
+Friend Module MessageBoxes
+    Public Function Answer(ByVal action As Action, Optional ByVal button As DialogResult = DialogResult.OK) As List(Of String)
+        Dim shown As New List(Of String)
+        Dim watcher As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler watcher.Tick, Sub()
+                                     For Each f As Form In Application.OpenForms
+                                         If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                                             Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                             shown.Add(f.Text & ": " & CStr(text.GetValue(f)))
+                                             f.DialogResult = button
+                                             Exit For
+                                         End If
+                                     Next
+                                 End Sub
+        watcher.Start()
+        Try
+            action()
+        Finally
+            watcher.Dispose()
+        End Try
+        Return shown
+    End Function
+End Module
