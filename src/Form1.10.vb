@@ -11,7 +11,7 @@ Partial Friend Class Form1
     Public WithEvents txtKey As System.Windows.Forms.TextBox
     Public WithEvents cboHKey As System.Windows.Forms.ComboBox
 
-    Private Sub Timer2_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Timer2_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer2.Tick
         ' Disabled first so this check runs only once. dsys1 starts at 0 and becomes -1 when the
         ' key is missing or does not match.
         Timer2.Enabled = False
@@ -194,7 +194,7 @@ err_pac1:
 
     End Sub
 
-    Private Sub Timer3_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Timer3_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer3.Tick
         Timer3.Enabled = False
 
         Dim i As Short
@@ -203,7 +203,7 @@ err_pac1:
         b_demo = True
     End Sub
 
-    Private Sub Timer4_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Timer4_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer4.Tick
         Timer4.Enabled = False
 
         sys9 = sys8
@@ -215,20 +215,20 @@ err_pac1:
 
     End Sub
 
-    Private Sub Timer5_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Timer5_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer5.Tick
         Timer5.Enabled = False
         If sys6 = sys6 Then sys7 = sys6 Else sys7 = sys6
         Timer9.Enabled = True
         Timer6.Enabled = True
     End Sub
 
-    Private Sub Timer6_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Timer6_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer6.Tick
         If sys7 = sys7 Then sys8 = sys7 Else sys8 = sys7
         Timer6.Enabled = False
         Timer7.Enabled = True
     End Sub
 
-    Private Sub Timer7_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Timer7_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer7.Tick
         If sys8 = sys8 And sys8 <> "" Then sys9 = sys8
         Timer7.Enabled = False
 

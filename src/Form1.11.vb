@@ -2,7 +2,7 @@ Partial Friend Class Form1
     Inherits System.Windows.Forms.Form
 
 #Region "tmr8"
-    Private Sub Timer8_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Timer8_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer8.Tick
         '------------------------------------
         Dim co As Short
 		Dim v As Object
@@ -222,7 +222,7 @@ skl1112:
 #End Region
 
 #Region "Timer9  Tick"
-    Private Sub Timer9_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Timer9_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer9.Tick
         ' Copies sys8 into sys9 while sys9 is empty, then stops itself once a value is present.
         If sys9 = "" Then
             sys9 = sys8
@@ -233,7 +233,7 @@ skl1112:
 #End Region
 
 #Region " Form1_FormClosing "
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Dim bb As Short
         If Text29.Text <> "END" Then
             bb = MsgBox("Желаете выйти из программы ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Завершение работы")

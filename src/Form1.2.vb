@@ -56,7 +56,7 @@ Partial Friend Class Form1
         End If
     End Sub
 
-   Private Sub Check11_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+   Private Sub Check11_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check11.CheckStateChanged
         If Not IsInitializing Then Exit Sub
         If Check11.CheckState = System.Windows.Forms.CheckState.Checked Then
 
@@ -72,7 +72,7 @@ Partial Friend Class Form1
         End If
     End Sub
 
-    Private Sub Check12_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Check12_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check12.CheckStateChanged
         If Not IsInitializing Then Exit Sub
         If Check12.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text21.ReadOnly = True
@@ -84,7 +84,7 @@ Partial Friend Class Form1
         End If
     End Sub
 
-    Private Sub Check13_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Check13_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check13.CheckStateChanged
         If Not IsInitializing Then Exit Sub
         If Check13.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text20.ReadOnly = True
@@ -96,7 +96,7 @@ Partial Friend Class Form1
         End If
     End Sub
 
-    Private Sub Check14_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Check14_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check14.CheckStateChanged
         If Not IsInitializing Then Exit Sub
         If Check14.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text19.ReadOnly = True
@@ -108,7 +108,7 @@ Partial Friend Class Form1
         End If
     End Sub
 
-    Private Sub Check15_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Check15_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check15.CheckStateChanged
         If Not IsInitializing Then Exit Sub
         If Check15.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text18.ReadOnly = True
@@ -174,7 +174,7 @@ Partial Friend Class Form1
         End If
     End Sub
 
-    Private Sub Check16_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Check16_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check16.CheckStateChanged
         If Not IsInitializing Then Exit Sub
         If Check16.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text16.ReadOnly = True
@@ -211,7 +211,7 @@ Partial Friend Class Form1
         End If
     End Sub
 
-    Private Sub Check18_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Check18_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check18.CheckStateChanged
         If Not IsInitializing Then Exit Sub
         If Check18.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text23.ReadOnly = True
@@ -223,7 +223,7 @@ Partial Friend Class Form1
         End If
     End Sub
 
-    Private Sub Check19_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Check19_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check19.CheckStateChanged
         If Not IsInitializing Then Exit Sub
         If Check19.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text24.ReadOnly = True
@@ -279,7 +279,7 @@ Partial Friend Class Form1
         End If
     End Sub
 
-    Private Sub Check20_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Check20_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check20.CheckStateChanged
         If Not IsInitializing Then Exit Sub
         If Check20.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text25.ReadOnly = True
@@ -291,7 +291,7 @@ Partial Friend Class Form1
         End If
     End Sub
 
-    Private Sub Check21_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Check21_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check21.CheckStateChanged
         If Not IsInitializing Then Exit Sub
         If Check21.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text26.ReadOnly = True
@@ -303,7 +303,7 @@ Partial Friend Class Form1
         End If
     End Sub
 
-    Private Sub Check22_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Check22_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check22.CheckStateChanged
         If Not IsInitializing Then Exit Sub
         If Check22.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text27.ReadOnly = True
@@ -315,7 +315,7 @@ Partial Friend Class Form1
         End If
     End Sub
 
-    Private Sub Check23_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Check23_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check23.CheckStateChanged
         If Not IsInitializing Then Exit Sub
         If Check23.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text28.ReadOnly = True
@@ -327,7 +327,7 @@ Partial Friend Class Form1
         End If
     End Sub
 
-    Private Sub Check24_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Check24_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check24.CheckStateChanged
         If Not IsInitializing Then Exit Sub
         If Check24.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text30.ReadOnly = True
@@ -342,7 +342,7 @@ Partial Friend Class Form1
         End If
     End Sub
 
-    Private Sub Check25_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Check25_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check25.CheckStateChanged
         If Not IsInitializing Then Exit Sub
         If Check25.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text31.ReadOnly = True
@@ -371,7 +371,7 @@ Partial Friend Class Form1
         End If
     End Sub
 
-    Private Sub Check26_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Check26_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check26.CheckStateChanged
         If Not IsInitializing Then Exit Sub
         If Check26.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text33.ReadOnly = True

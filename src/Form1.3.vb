@@ -169,32 +169,32 @@ Partial Friend Class Form1
 		sys9 = sys8
 	End Sub
 
-	Private Sub Command11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Command11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command11.Click
 		MsgBox("При включенной опции 'АВТО' значение берется из прайса города.", MsgBoxStyle.Information, "Исходные данные")
 		sys9 = sys8
 	End Sub
 
-	Private Sub Command12_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Command12_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command12.Click
 		MsgBox("При включенной опции 'АВТО' стоимость работы берется из прайса города. Объем: площадь подошвы фундамента.", MsgBoxStyle.Information, "Исходные данные")
 		sys9 = sys8
 	End Sub
 
-	Private Sub Command13_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Command13_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command13.Click
 		MsgBox("При включенной опции 'АВТО' значение берется из прайса города.", MsgBoxStyle.Information, "Исходные данные")
 		sys9 = sys8
 	End Sub
 
-	Private Sub Command14_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Command14_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command14.Click
 		MsgBox("При включенной опции 'АВТО' значение берется из прайса города.", MsgBoxStyle.Information, "Исходные данные")
 		sys9 = sys8
 	End Sub
 
-	Private Sub Command15_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Command15_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command15.Click
 		MsgBox("При включенной опции 'АВТО' принимается монтаж одного сборного элемента за 15мин. Сборные подушки и блоки ФБС (600x600мм) принимаются длиной 2.4м.", MsgBoxStyle.Information, "Исходные данные")
 		sys9 = sys8
 	End Sub
 
-	Private Sub Command16_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Command16_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command16.Click
 		MsgBox("При включенной опции 'АВТО' время забивки одной сваи принимается 1час.", MsgBoxStyle.Information, "Исходные данные")
 		sys9 = sys8
 	End Sub
@@ -204,12 +204,12 @@ Partial Friend Class Form1
 		sys9 = sys8
 	End Sub
 
-	Private Sub Command18_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Command18_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command18.Click
 		MsgBox("При включенной опции 'АВТО' стоимость работы берется из прайса города. Объем: площадь подошвы фундамента.", MsgBoxStyle.Information, "Исходные данные")
 		sys9 = sys8
 	End Sub
 
-	Private Sub Command19_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Command19_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command19.Click
 		' Form4 opens only for this exact company name. The comparison is case-sensitive under the
 		' default Option Compare Binary.
 		If Combo5.Text <> "ГИПРОстрой" Then
@@ -227,24 +227,24 @@ Partial Friend Class Form1
 		sys9 = sys8
 	End Sub
 
-	Private Sub Command20_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Command20_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command20.Click
 		' Hidden, not closed, so the entered values remain when the form is shown again.
 		Me.Visible = False
 		Form7.Visible = True
 		Form7.Activate()
 	End Sub
 
-	Private Sub Command21_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Command21_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command21.Click
 		MsgBox("Если вы хотите, чтобы ваша фирма появился в общем списке пишите нам на mail@firm.example", MsgBoxStyle.Information, "Исходные данные")
 		sys9 = sys8
 	End Sub
 
-	Private Sub Command24_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Command24_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command24.Click
 		MsgBox("При включенной опции 'АВТО' значение берется из прайса города.", MsgBoxStyle.Information, "Исходные данные")
 		sys9 = sys8
 	End Sub
 
-	Private Sub Command29_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Command29_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command29.Click
 		s11sys = sys6
 		Dim digit As Double
 		Dim shifted As Double

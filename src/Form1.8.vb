@@ -60,7 +60,7 @@ Partial Friend Class Form1
 	''' Text28 are copied from the same-named boxes on Form4. Renaming a box on either form breaks
 	''' this pairing.
 	''' </summary>
-	Private Sub Command8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Command8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command8.Click
 		Check11.CheckState = System.Windows.Forms.CheckState.Unchecked
 		Check18.CheckState = System.Windows.Forms.CheckState.Unchecked
 		Check19.CheckState = System.Windows.Forms.CheckState.Unchecked
@@ -81,7 +81,7 @@ Partial Friend Class Form1
 		Text28.Text = Form4.Text28.Text
 	End Sub
 	
-	Private Sub Command9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Command9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command9.Click
 		MsgBox("При включенной опции 'АВТО' стоимость работы берется из прайса города. Объем: 5% объема разрабатываемого, но не менее 1м3.", MsgBoxStyle.Information + MsgBoxStyle.OKOnly, "Исходные данные")
 		sys9 = sys8
 	End Sub
@@ -91,7 +91,7 @@ Partial Friend Class Form1
 	''' to the first activation. IsInitializing is set before that exit, so it is True after every
 	''' activation.
 	''' </summary>
-	Private Sub Form1_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Form1_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
 		
 		
 		IsInitializing = True

@@ -286,7 +286,7 @@ err_2:
 		Check25_CheckStateChanged(Check25, New System.EventArgs())
 		Check26_CheckStateChanged(Check26, New System.EventArgs())
 	End Sub
-	Private Sub Text34_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Text34_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text34.TextChanged
 		If Not IsInitializing Then Exit Sub
 		' dvv counts text changes. Each change must add exactly one character to the last accepted
 		' value in sys66, or the program ends. With sys66 "AB", the text "ABC" at dvv 3 is
@@ -305,7 +305,7 @@ err_2:
 			sys66 = Text34.Text
 		End If
 	End Sub
-	Private Sub Text34_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text34_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text34.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
 		' sys5 collects every key pressed, including ones the box later rejects.
@@ -358,7 +358,7 @@ err_2:
 		Check16_CheckStateChanged(Check16, New System.EventArgs())
 		sys9 = sys8
 	End Sub
-	Private Sub Timer10_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Timer10_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer10.Tick
 		' Counts dott down once per tick, shown in kl's caption. Frame2 is re-enabled only when it
 		' reaches 0.
 		If dott = 0 Then
@@ -384,7 +384,7 @@ err_2:
 		Next jjj
 		s11sys = sss & Microsoft.VisualBasic.Right(s11sys, 2)
 	End Sub
-	Private Sub Timer11_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Timer11_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer11.Tick
 		Timer11.Enabled = False
 		On Error GoTo err_1
 		' File 11 is held open with LockWrite, so a second open of the same file for output fails.
@@ -397,7 +397,7 @@ err_1:
 	''' <summary>
 	''' Ends the whole process, not only this form.
 	''' </summary>
-	Private Sub Timer12_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Timer12_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer12.Tick
 		sys9 = sys8
 		Form2.Close()
 		End

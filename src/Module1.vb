@@ -21,4 +21,43 @@ Module Module1
     Public ttime As Date
     Public fso As Scripting.FileSystemObject
     Public fdrv As Scripting.Drive
+
+    ' 6 этап расчета: the stage flags that Command39 (Form1) and Command64 (Form7) wait for.
+    Public Sub xxx()
+        dsys6 = 1
+        dsys5 = 5
+    End Sub
+
+    ' A response code has been entered (Command29): the window stays locked until Timer10's
+    ' countdown re-enables it.
+    Public Sub yyy()
+        Form1.Frame2.Enabled = False
+    End Sub
+
+    ' The board's serial number, "" where the host gives none.
+    Public Function GetMotherBoardID() As String
+        GetMotherBoardID = WmiValue("Win32_BaseBoard", "SerialNumber")
+        If GetMotherBoardID = "" Then
+            Try
+                GetMotherBoardID = Trim(My.Computer.FileSystem.ReadAllText("/sys/class/dmi/id/board_serial"))
+            Catch
+            End Try
+        End If
+    End Function
+
+    ' The processor's identifier, "" where the host gives none.
+    Public Function GetProcessorID() As String
+        Return WmiValue("Win32_Processor", "ProcessorId")
+    End Function
+
+    ' The first instance's value of a WMI property; "" where WMI or the value is missing.
+    Private Function WmiValue(ByVal wmiClass As String, ByVal name As String) As String
+        Try
+            For Each mo As System.Management.ManagementObject In New System.Management.ManagementObjectSearcher("SELECT " & name & " FROM " & wmiClass).Get()
+                Return Trim(CStr(mo(name)))
+            Next
+        Catch
+        End Try
+        Return ""
+    End Function
 End Module

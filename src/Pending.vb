@@ -109,24 +109,6 @@ Module Pending7
     Public Sub prochee()
     End Sub
 End Module
-Module PendingLicence
-    Public Sub xxx()
-    End Sub
-    Public Sub yyy()
-    End Sub
-    Public Function CreateMutex(ByVal a As Integer, ByVal b As Integer, ByVal n As String) As Integer
-    End Function
-    Public Function GetMotherBoardID() As String
-        Return ""
-    End Function
-    Public Function GetProcessorID() As String
-        Return ""
-    End Function
-End Module
-Partial Friend Class Form1
-    Sub cmdGetValue_Click()
-    End Sub
-End Class
 Friend Class Form8
     Inherits System.Windows.Forms.Form
     Public T1, T11, Text1 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray

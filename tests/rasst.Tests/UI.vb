@@ -14,6 +14,7 @@ Friend Module UI
             Dim t As New Thread(Sub()
                                     host = New Control()
                                     host.CreateControl()
+                                    MessageBoxes.Watch()
                                     ready.Set()
                                     Application.Run()
                                 End Sub)
@@ -32,30 +33,54 @@ Friend Module UI
                     End Sub)
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
+
+    ' A click on a control that has no PerformClick (a label, a picture), as the mouse gives it.
+    Public Sub Click(ByVal target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    ' Pumps the program's messages (its timers among them) until the condition holds or the time is up.
+    Public Function WaitFor(ByVal condition As Func(Of Boolean), ByVal seconds As Integer) As Boolean
+        Dim until As Date = Now.AddSeconds(seconds)
+        While Not condition() And Now < until
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+        Return condition()
+    End Function
 End Module
 
-' Answers every message box that the action shows with the given button, as a user would, and
-' returns the title and text of each.
+' Answers every message box that the program shows, as a user would: with the button that the
+' running Answer asks for, else OK. All keeps the title and text of each.
 Friend Module MessageBoxes
-    Public Function Answer(ByVal action As Action, Optional ByVal button As DialogResult = DialogResult.OK) As List(Of String)
-        Dim shown As New List(Of String)
+    Public ReadOnly All As New List(Of String)
+    Private ReadOnly shown As New List(Of String)
+    Private button As DialogResult = DialogResult.OK
+
+    Friend Sub Watch()
         Dim watcher As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler watcher.Tick, Sub()
                                      For Each f As Form In Application.OpenForms
-                                         If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                                         If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then
                                              Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                                              shown.Add(f.Text & ": " & CStr(text.GetValue(f)))
+                                             All.Add(shown(shown.Count - 1))
                                              f.DialogResult = button
                                              Exit For
                                          End If
                                      Next
                                  End Sub
         watcher.Start()
+    End Sub
+
+    Public Function Answer(ByVal action As Action, Optional ByVal answerWith As DialogResult = DialogResult.OK) As List(Of String)
+        shown.Clear()
+        button = answerWith
         Try
             action()
         Finally
-            watcher.Dispose()
+            button = DialogResult.OK
         End Try
-        Return shown
+        Return New List(Of String)(shown)
     End Function
 End Module
