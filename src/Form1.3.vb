@@ -212,12 +212,12 @@ Partial Friend Class Form1
 	Private Sub Command19_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command19.Click
 		' Form4 opens only for this exact company name. The comparison is case-sensitive under the
 		' default Option Compare Binary.
-		If Combo5.Text <> "ГИПРОстрой" Then
+		If Combo5.Text <> "СтройПример" Then
 			MsgBox("Выберите фирму!", MsgBoxStyle.Exclamation, "Город")
 			Exit Sub
 		End If
 		Form4.Show()
-		' This form is disabled while Form4 is open. Nothing in this class enables it again.
+		' This form is disabled while Form4 is open; closing Form4 enables it again.
 		Me.Enabled = False
 		sys9 = sys8
 	End Sub

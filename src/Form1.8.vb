@@ -287,10 +287,10 @@ Partial Friend Class Form1
 				Frame11.Enabled = False
 				Frame12.Enabled = True
 				Frame13.Enabled = False
-				' Type 4 selects Option2, but the Option1 handler is still the one invoked. It
-				' re-evaluates the pair after the change.
+				' Type 4 selects Option2; the Option1 handler, given the checked button, re-evaluates
+				' the pair after the change.
 				Option2.Checked = True
-				Option1_CheckedChanged(Option1, New System.EventArgs())
+				Option1_CheckedChanged(Option2, New System.EventArgs())
 				Check2_CheckStateChanged(Check2, New System.EventArgs())
 				Check29_CheckStateChanged(Check29, New System.EventArgs())
 				Check5_CheckStateChanged(Check5, New System.EventArgs())

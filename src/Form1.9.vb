@@ -215,8 +215,9 @@ err_2:
 	Private Sub Option2_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option2.CheckedChanged
 		If Not IsInitializing Then Exit Sub
 		If eventSender.Checked Then
-			' Option1's handler reads Option1.Checked, so it serves both radio buttons.
-			Option1_CheckedChanged(Option1, New System.EventArgs())
+			' Option1's handler reads Option1.Checked, so it serves both radio buttons; it acts
+			' only for a checked sender.
+			Option1_CheckedChanged(eventSender, New System.EventArgs())
 			sys9 = sys8
 		End If
 	End Sub

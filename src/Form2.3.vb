@@ -144,25 +144,25 @@ Partial Friend Class Form2
     End Sub
 	
 	
-    Private Sub Frame2_MouseMove(ByRef Button As Short, ByRef Shift As Short, ByRef X As Single, ByRef Y As Single)
+    Private Sub Frame2_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Frame2.MouseMove
         If Not VB.Right(Form1.Text29.Text, 1) <> "!" Then
             Me.Visible = False
         End If
     End Sub
 	
-    Private Sub Frame4_MouseMove(ByRef Button As Short, ByRef Shift As Short, ByRef X As Single, ByRef Y As Single)
+    Private Sub Frame4_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Frame4.MouseMove
         If Not VB.Right(Form1.Text29.Text, 1) <> "!" Then
             Me.Visible = False
         End If
     End Sub
 	
-    Private Sub Frame5_MouseMove(ByRef Button As Short, ByRef Shift As Short, ByRef X As Single, ByRef Y As Single)
+    Private Sub Frame5_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Frame5.MouseMove
         If Not VB.Right(Form1.Text29.Text, 1) <> "!" Then
             Me.Visible = False
         End If
     End Sub
 	
-    Private Sub Frame7_MouseMove(ByRef Button As Short, ByRef Shift As Short, ByRef X As Single, ByRef Y As Single)
+    Private Sub Frame7_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Frame7.MouseMove
         If Not VB.Right(Form1.Text29.Text, 1) <> "!" Then
             Me.Visible = False
         End If

@@ -119,14 +119,3 @@ Friend Class Form12
     Public Text36, Text37 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
     Public Check37, Check38 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
 End Class
-Friend Class Form4
-    Inherits System.Windows.Forms.Form
-    Public Text22, Text23, Text24, Text25, Text26, Text27, Text28 As System.Windows.Forms.TextBox
-End Class
-Friend Class Form5
-    Inherits System.Windows.Forms.Form
-    Public t1 As System.Windows.Forms.TextBox
-End Class
-Friend Class Form6
-    Inherits System.Windows.Forms.Form
-End Class
