@@ -16,9 +16,9 @@ Partial Class Form1
 
 
         ' Errors from the dialog jump to L2, whose Resume L0 leaves the method without touching
-        ' the form.
+        ' the form. Cancel leaves it too.
         On Error GoTo L2
-        getfileOpen.ShowDialog()
+        If getfileOpen.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         ' The save dialog is pointed at the same file, so a later save defaults to the file just
         ' opened.
         getfileSave.FileName = getfileOpen.FileName
@@ -336,16 +336,13 @@ Partial Class Form1
         ' loop is evaluated once, so a count of 3 reads exactly 3 items.
         Input(1, ch)
         Me.Combo4.Items.Clear()
-        ' This value is read into ss and not applied anywhere, but it still has to be consumed to
-        ' keep the later reads aligned.
+        ' The saved selected index, -1 when nothing was selected.
         Input(1, ss)
         For ch = 1 To ch
             Input(1, ff)
             Me.Combo4.Items.Add(ff)
         Next ch
-        ' id has not been assigned yet at this point, so it is still 0. A list with no items makes
-        ' this assignment fail and jump to L1.
-        Combo4.SelectedIndex = id
+        Combo4.SelectedIndex = ss
         Input(1, ch)
         Me.Combo5.Items.Clear()
         Input(1, ss)
@@ -353,7 +350,7 @@ Partial Class Form1
             Input(1, ff)
             Me.Combo5.Items.Add(ff)
         Next ch
-        Combo5.SelectedIndex = id
+        Combo5.SelectedIndex = ss
         Input(1, ch)
         Me.Combo13.Items.Clear()
         Input(1, ss)
@@ -361,7 +358,7 @@ Partial Class Form1
             Input(1, ff)
             Me.Combo13.Items.Add(ff)
         Next ch
-        Combo13.SelectedIndex = id
+        Combo13.SelectedIndex = ss
 
         Input(1, ff)
         Me.Combo1.Enabled = CBool(ff)

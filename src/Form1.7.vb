@@ -9,7 +9,7 @@ Partial Friend Class Form1
         getfileSave.Filter = "Фаилы (*.rss)|*.rss|Все файлы (*.*)|*.*"
 ' An error raised by the dialog goes to L2, which resumes at L0, so the view is still refreshed.
 On Error GoTo L2
-        getfileSave.ShowDialog()
+        If getfileSave.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         ' The chosen name is copied into the open dialog, and FileName below is read from there.
         getfileOpen.FileName = getfileSave.FileName
 On Error GoTo 0
@@ -27,8 +27,8 @@ On Error GoTo 0
         ' the writes then succeed.
         Frame9.Enabled = True : Frame10.Enabled = True : Frame11.Enabled = True
         Frame12.Enabled = True : Frame13.Enabled = True
-' From here any write error jumps to L1, shows a message and resumes at L0, so the view is
-' refreshed even after a failed save. FileClose below is reached only when every write succeeds.
+' From here any write error jumps to L1, shows a message, closes the file and resumes at L0, so
+' the view is refreshed even after a failed save.
 On Error GoTo L1
         ' Values are written with no names, so position alone identifies each one. Inserting,
         ' removing or reordering any line shifts every value after it. ity comes first.
@@ -402,6 +402,7 @@ L0:
         Exit Sub
 ' Execution falls through to L2, whose Resume L0 clears the error and continues with the refresh.
 L1:     MsgBox("Ошибка записи файла", MsgBoxStyle.Critical, "Сохранение данных")
+        FileClose(1)
 L2:
 988:    Resume L0
     End Sub

@@ -50,8 +50,8 @@ Friend Module UI
     End Function
 End Module
 
-' Answers every message box that the program shows, as a user would: with the button that the
-' running Answer asks for, else OK. All keeps the title and text of each.
+' Answers every message box and file dialog that the program shows, as a user would: with the
+' button that the running Answer asks for, else OK. All keeps the title and text of each message.
 Friend Module MessageBoxes
     Public ReadOnly All As New List(Of String)
     Private ReadOnly shown As New List(Of String)
@@ -60,13 +60,16 @@ Friend Module MessageBoxes
     Friend Sub Watch()
         Dim watcher As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler watcher.Tick, Sub()
-                                     For Each f As Form In Application.OpenForms
-                                         If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then
+                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                         If Not f.Visible Or f.DialogResult <> DialogResult.None Then Continue For
+                                         If f.GetType().Name = "MessageBoxForm" Then
                                              Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                                              shown.Add(f.Text & ": " & CStr(text.GetValue(f)))
                                              All.Add(shown(shown.Count - 1))
                                              f.DialogResult = button
-                                             Exit For
+                                         ElseIf f.GetType().Name = "DialogForm" Then
+                                             ' A file dialog: its own Save/Open or Cancel button, so the name already set stays.
+                                             If button = DialogResult.Cancel Then f.CancelButton.PerformClick() Else f.AcceptButton.PerformClick()
                                          End If
                                      Next
                                  End Sub
