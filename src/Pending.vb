@@ -127,16 +127,6 @@ Partial Friend Class Form1
     Sub cmdGetValue_Click()
     End Sub
 End Class
-Friend Class Form8
-    Inherits System.Windows.Forms.Form
-    Public T1, T11, Text1 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
-    Public Ch1 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
-End Class
-Friend Class Form12
-    Inherits System.Windows.Forms.Form
-    Public Text36, Text37 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
-    Public Check37, Check38 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
-End Class
 Friend Class Form4
     Inherits System.Windows.Forms.Form
     Public Text22, Text23, Text24, Text25, Text26, Text27, Text28 As System.Windows.Forms.TextBox
