@@ -109,13 +109,3 @@ Module Pending7
     Public Sub prochee()
     End Sub
 End Module
-Friend Class Form8
-    Inherits System.Windows.Forms.Form
-    Public T1, T11, Text1 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
-    Public Ch1 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
-End Class
-Friend Class Form12
-    Inherits System.Windows.Forms.Form
-    Public Text36, Text37 As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
-    Public Check37, Check38 As Microsoft.VisualBasic.Compatibility.VB6.CheckBoxArray
-End Class

@@ -28,7 +28,7 @@ Public Class LicenceTests
         UI.Run(Sub()
                    Dim f = StartedInDemoMode()
                    Dim shown = MessageBoxes.Answer(Sub() UI.Click(f.m_kl_loc), DialogResult.Yes)
-                   Assert.True(f.Frame5.Visible)
+                   Assert.True(f.Frame5.Visible, "frame5")
                    f.Text34.Focus()
                    SendKeys.SendWait("4817263")
                    Application.DoEvents()
@@ -38,11 +38,11 @@ Public Class LicenceTests
                    Assert.False(f.Frame5.Visible)
                    Assert.False(f.Frame2.Enabled)
                    ' Timer5 → 6 → 7 → 8 check the code; a refused one shows the demo message again.
-                   Assert.True(UI.WaitFor(Function() MessageBoxes.All.Count > demoMessages, 60))
+                   Assert.True(UI.WaitFor(Function() MessageBoxes.All.Count > demoMessages, 60), "msg")
                    Assert.Equal(0.0, rasst.Module1.dsys2)
-                   Assert.True(f.kl.Visible)
+                   Assert.True(f.kl.Visible, "kl")
                    Assert.False(IO.File.Exists(Replace(rasst.Module1.stempdir_, "\", "/") & "pro"))
-                   Assert.True(UI.WaitFor(Function() f.Frame2.Enabled, 40))
+                   Assert.True(UI.WaitFor(Function() f.Frame2.Enabled, 40), "frame2 " & f.kl.Text & " " & rasst.Module1.dott)
                End Sub)
     End Sub
 
