@@ -61,15 +61,15 @@ Friend Module MessageBoxes
         Dim watcher As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler watcher.Tick, Sub()
                                      For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                         If Not f.Visible Or f.DialogResult <> DialogResult.None Then Continue For
-                                         If f.GetType().Name = "MessageBoxForm" Then
+                                         If Not f.Visible Then Continue For
+                                         If f.GetType().Name = "MessageBoxForm" And f.DialogResult = DialogResult.None Then
                                              Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                                              shown.Add(f.Text & ": " & CStr(text.GetValue(f)))
                                              All.Add(shown(shown.Count - 1))
                                              f.DialogResult = button
                                          ElseIf f.GetType().Name = "DialogForm" Then
-                                             ' A file dialog: its own Save/Open or Cancel button, so the name already set stays.
-                                             If button = DialogResult.Cancel Then f.CancelButton.PerformClick() Else f.AcceptButton.PerformClick()
+                                             ' A file dialog: its own Save/Open button takes the file name that the test set before.
+                                             If button = DialogResult.Cancel Then f.DialogResult = button Else f.AcceptButton.PerformClick()
                                          End If
                                      Next
                                  End Sub
