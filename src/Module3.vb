@@ -1,0 +1,184 @@
+Option Strict Off
+Option Explicit On
+Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
+Module Module3
+	' AUTO quantities of the roof, stairs, facade, gas and foam blocks (Form14.Text36), of the interior
+	' finishing (Form11.Text1), of the machinery hours (Form8.T11) and of the other costs
+	' (Form14.Text39). Each routine writes its field only while that field's «Авто» box is ticked.
+	' Form7.Text1: (11), (10), (9) external walls, internal walls, partitions, m2; (44) pitched roof,
+	' (45) flat roof, (46) mansard, m2; (48) roof and (49) mansard insulation, mm. Form7.Text2: volume, m3.
+
+	Private Function T(ByVal i As Short) As Double
+		Return Val(Form7.Text1(i).Text)
+	End Function
+
+	Private Function Ch(ByVal i As Short) As Boolean
+		Return Form7.Check2(i).CheckState = System.Windows.Forms.CheckState.Checked
+	End Function
+
+	Private Sub Kr(ByVal i As Short, ByVal x As Double, Optional ByVal f As String = "0.0#")
+		If Form14.Check37(i).CheckState = System.Windows.Forms.CheckState.Checked Then Form14.Text36(i).Text = VB6.Format(x, f)
+	End Sub
+
+	' Form14 help texts (Form14.3.vb): films take 5% overlap; a pitched roof (cold attic) counts 80%.
+	Public Sub plenka()
+		Dim s As Double = T(46) + 0.8 * T(44)
+		' «по площади плоской кровли (без панелей), мансарды»
+		If Not Form7.Option1(6).Checked Then s = s + T(45)
+		Kr(0, s * 1.05)
+	End Sub
+
+	Public Sub plenka1()
+		Kr(3, (T(46) + 0.8 * T(44)) * 1.05)
+	End Sub
+
+	Public Sub plenkav()
+		If Ch(41) Then Kr(22, T(11) * 1.05) Else Kr(22, 0)
+	End Sub
+
+	Public Sub uteplkr()
+		Kr(1, (T(46) * T(49) + 0.8 * T(44) * T(48)) / 1000)
+		Kr(21, T(45) * T(48) / 1000)
+	End Sub
+
+	Public Sub dsp()
+		If Form7.Option1(9).Checked Then Kr(2, T(46)) Else Kr(2, 0)
+	End Sub
+
+	' Flat roof base: Option1(5) профлист, (6) сендвичпанель, (10) плита.
+	Public Sub proflist()
+		If Form7.Option1(5).Checked Then Kr(4, T(45) * 1.1) Else Kr(4, 0)
+	End Sub
+
+	Public Sub csp()
+		If Form7.Option1(5).Checked Then Kr(5, T(45)) Else Kr(5, 0)
+	End Sub
+
+	Public Sub dsp1()
+		If Form7.Option1(5).Checked Then Kr(6, T(45)) Else Kr(6, 0)
+	End Sub
+
+	Public Sub penobeton()
+		If Form7.Option1(10).Checked Then Kr(7, T(45) * 0.1) Else Kr(7, 0)
+	End Sub
+
+	Public Sub sendvichkrov()
+		If Form7.Option1(6).Checked Then Kr(12, T(45)) Else Kr(12, 0)
+	End Sub
+
+	Public Sub rulonka()
+		If Form7.Option1(6).Checked Then Kr(15, 0) Else Kr(15, T(45) * 1.05 * 2)
+	End Sub
+
+	' Tiles: Option1(3) металлочерепица, (4) гибкая черепица.
+	Public Sub fanera()
+		If Form7.Option1(4).Checked Then Kr(8, T(44) + T(46)) Else Kr(8, 0)
+	End Sub
+
+	Public Sub metalcher()
+		If Form7.Option1(3).Checked Then Kr(9, (T(44) + T(46)) * 1.15) Else Kr(9, 0)
+	End Sub
+
+	Public Sub gibcher()
+		If Form7.Option1(4).Checked Then Kr(10, T(44) + T(46)) Else Kr(10, 0)
+	End Sub
+
+	' 400 mm along 3/4 of the flat roof's perimeter, taken as a square's, and 0.2 m2 for every 6 m2
+	' of sandwich wall panels.
+	Public Sub fason()
+		Dim s As Double = 0.75 * 4 * Math.Sqrt(T(45)) * 0.4
+		If Ch(3) Then s = s + T(11) / 6 * 0.2
+		Kr(11, s)
+	End Sub
+
+	' Block volume is the masonry volume times 0.97, which rabota divides back out (Form7.8.vb).
+	Public Sub gazobet()
+		Kr(13, (T(11) * T(16) + T(10) * T(7)) / 1000 * 0.97)
+		Kr(18, T(9) * T(28) / 1000 * 0.97)
+	End Sub
+
+	Public Sub penobet()
+		Kr(14, (T(11) * T(17) + T(10) * T(20)) / 1000 * 0.97)
+		Kr(19, T(9) * T(29) / 1000 * 0.97)
+	End Sub
+
+	Public Sub kraskaf()
+		If Ch(46) Then Kr(20, T(11) * 0.3) Else Kr(20, 0)
+	End Sub
+
+	' Stairs (Form15): only «Сборные ж/б ступени по метал. косоурам». Flights are 75% of the stair
+	' area and landings 25%; a step is the flight width by a 0.3 m tread.
+	Public Sub stupen()
+		If Form15.Option1(3).Checked And Val(Form15.Text1(0).Text) > 0 Then Kr(16, Val(Form15.Text1(11).Text) * 0.75 / Val(Form15.Text1(0).Text) / 0.3, "0") Else Kr(16, 0)
+	End Sub
+
+	Public Sub plitalest()
+		If Form15.Option1(3).Checked Then Kr(17, Val(Form15.Text1(11).Text) * 0.25) Else Kr(17, 0)
+	End Sub
+
+	' Interior finishing (Form11): Check2(n) ticks the finish, Check23(n) is its «Авто» box,
+	' Text1(k) its area. Internal walls and partitions count on both sides.
+	Private Sub Ot(ByVal n As Short, ByVal k As Short, ByVal x As Double)
+		If Form11.Check23(n).CheckState = System.Windows.Forms.CheckState.Checked And Form11.Check2(n).CheckState = System.Windows.Forms.CheckState.Checked Then Form11.Text1(k).Text = VB6.Format(x, "0.0#")
+	End Sub
+
+	' Plaster only on slag block, brick and ceramic stone.
+	Private Function Shtuk() As Double
+		Dim s As Double = 0
+		If Ch(0) Or Ch(1) Or Ch(44) Then s = T(11)
+		If Ch(13) Or Ch(12) Or Ch(7) Then s = s + 2 * T(10)
+		If Ch(14) Or Ch(15) Then s = s + 2 * T(9)
+		Return s
+	End Function
+
+	Public Sub shersht()
+		Ot(0, 8, Shtuk())
+	End Sub
+
+	Public Sub chissht()
+		Ot(1, 0, Shtuk())
+	End Sub
+
+	Public Sub shpakl()
+		Ot(2, 1, T(11) + 2 * T(10) + 2 * T(9))
+	End Sub
+
+	' Plasterboard partitions (Form7.Check2(21)) are left out.
+	Public Sub gipsnakl()
+		If Ch(21) Then Ot(3, 2, T(11) + 2 * T(10)) Else Ot(3, 2, T(11) + 2 * T(10) + 2 * T(9))
+	End Sub
+
+	Public Sub gipsnakar()
+		If Ch(21) Then Ot(4, 3, T(11) + 2 * T(10)) Else Ot(4, 3, T(11) + 2 * T(10) + 2 * T(9))
+	End Sub
+
+	' Crane: 15 minutes per precast element (Form1's rule), the pieces counted as rabota counts
+	' them: slabs 1.2x6 m, purlins and girders 0.5x6x0.2 m, lintels 0.22x1.5x0.12 m.
+	Public Sub rabota_krana()
+		If Form8.Ch1(34).CheckState <> System.Windows.Forms.CheckState.Checked Then Exit Sub
+		Form8.T11(0).Text = VB6.Format((T(4) / 1.2 / 6 + (T(31) + T(40)) / 0.5 / 6 / 0.2 + T(36) / 0.22 / 1.5 / 0.12) * 0.25, "0.0#")
+	End Sub
+
+	' Loader: one hour for every 10 (Form1's rule), here per 10 m3 of the building volume.
+	Public Sub rabota_pogruz()
+		If Form8.Ch1(35).CheckState <> System.Windows.Forms.CheckState.Checked Then Exit Sub
+		Form8.T11(1).Text = VB6.Format(Val(Form7.Text2.Text) / 10, "0.0#")
+	End Sub
+
+	' Other costs: Form17's rate per 1000 m3 of the building volume, in roubles.
+	Private Sub Pr(ByVal i As Short)
+		If Form14.Check36(i).CheckState = System.Windows.Forms.CheckState.Checked Then Form14.Text39(i).Text = VB6.Format(Val(Form17.Text39(i).Text) * Val(Form7.Text2.Text) / 1000, "0")
+	End Sub
+
+	Public Sub zarplata()
+		Pr(25)
+	End Sub
+
+	Public Sub elektro()
+		Pr(27)
+	End Sub
+
+	Public Sub prochee()
+		Pr(28)
+	End Sub
+End Module
