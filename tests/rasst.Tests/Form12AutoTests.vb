@@ -14,8 +14,6 @@ Public Class Form12AutoTests
             f7.Text1(i).Text = "0"
         Next
         f7.Check2(42).CheckState = CheckState.Unchecked
-        ' Form5 is still a skeleton (Pending.vb) without its report box.
-        If MyProject.Forms.Form5.t1 Is Nothing Then MyProject.Forms.Form5.t1 = New TextBox()
         For Each i As Short In {0, 1, 2, 3, 8}
             MyProject.Forms.Form11.Text1(i).Text = "0"
         Next
