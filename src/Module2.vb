@@ -240,11 +240,11 @@ Module Module2
 		If Form7.Option1(4).Checked Then Kr(10, T(44) + T(46)) Else Kr(10, 0)
 	End Sub
 
-	' 400 mm along 3/4 of the flat roof's perimeter, taken as a square's, and 0.2 m2 for every 6 m2
-	' of sandwich wall panels.
+	' 0.2 m2 for every 6 m2 of sandwich wall panels. The 400 mm strip along 3/4 of the flat roof's
+	' perimeter is left out: no input gives the perimeter.
 	Public Sub fason()
-		Dim s As Double = 0.75 * 4 * Math.Sqrt(T(45)) * 0.4
-		If Ch(3) Then s = s + T(11) / 6 * 0.2
+		Dim s As Double = 0
+		If Ch(3) Then s = T(11) / 6 * 0.2
 		Kr(11, s)
 	End Sub
 
@@ -264,9 +264,9 @@ Module Module2
 	End Sub
 
 	' Stairs (Form15): only «Сборные ж/б ступени по метал. косоурам». Flights are 75% of the stair
-	' area and landings 25%; a step is the flight width by a 0.3 m tread.
+	' area and landings 25%. No step size is given anywhere, so the steps are not counted.
 	Public Sub stupen()
-		If Form15.Option1(3).Checked And Val(Form15.Text1(0).Text) > 0 Then Kr(16, Val(Form15.Text1(11).Text) * 0.75 / Val(Form15.Text1(0).Text) / 0.3, "0") Else Kr(16, 0)
+		Kr(16, 0)
 	End Sub
 
 	Public Sub plitalest()
@@ -316,10 +316,11 @@ Module Module2
 		Form8.T11(0).Text = VB6.Format((T(4) / 1.2 / 6 + (T(31) + T(40)) / 0.5 / 6 / 0.2 + T(36) / 0.22 / 1.5 / 0.12) * 0.25, "0.0#")
 	End Sub
 
-	' Loader: one hour for every 10 (Form1's rule), here per 10 m3 of the building volume.
+	' Loader: only the building volume calls it, and no rate of hours per m3 is given anywhere, so
+	' none is counted.
 	Public Sub rabota_pogruz()
 		If Form8.Ch1(35).CheckState <> System.Windows.Forms.CheckState.Checked Then Exit Sub
-		Form8.T11(1).Text = VB6.Format(Val(Form7.Text2.Text) / 10, "0.0#")
+		Form8.T11(1).Text = "0"
 	End Sub
 
 	' Other costs: Form17's rate per 1000 m3 of the building volume, in roubles.

@@ -5,11 +5,7 @@ Public Class Form12AutoTests
     ' Form7 shown and ready, every Form7 input and Form11 area at 0, no belt, and every price, rate
     ' and other cost at 0, so that the report holds only what a test sets.
     Private Shared Sub Start()
-        Dim f7 = MyProject.Forms.Form7
-        f7.Show()
-        ' Under Xvfb no window manager activates a shown form, so raise its Activated event, which
-        ' sets Form7 ready (IsInitializing) as a user's click on it would.
-        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f7, New Object() {EventArgs.Empty})
+        Dim f7 = UI.Form7Shown()
         For i As Short = 0 To 54
             f7.Text1(i).Text = "0"
         Next
@@ -95,11 +91,7 @@ Public Class Form12AutoTests
                 f12.Text37(14).Text = "4000"
                 f12.Text37(15).Text = "10000"
                 MyProject.Forms.Form8.T1(9).Text = "1000"
-                rasst.Module1.b_demo = False
-                rasst.Module1.sys1 = "1" : rasst.Module1.sys2 = "1" : rasst.Module1.sys3 = "1" : rasst.Module1.sys4 = "1"
-                rasst.Module1.dsys4 = 4 : rasst.Module1.dsys5 = 5 : rasst.Module1.dsys6 = 1 : rasst.Module1.dsys7 = 4
-                rasst.Module1.dsyss = Val(rasst.Module1.sys99)
-                f7.Command64.PerformClick()
+                UI.Licensed(Sub() f7.Command64.PerformClick())
 
                 Dim t = MyProject.Forms.Form5.t1.Text
                 Assert.Contains(" Бетон:......12.0м3 * 5000руб/м3 = 60000.0руб", t)

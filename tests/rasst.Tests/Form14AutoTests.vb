@@ -9,9 +9,7 @@ Public Class Form14AutoTests
 
     ' Form7 open and ready, its roof, walls and floor inputs as the tests need them.
     Private Shared Function OpenForm7() As rasst.Form7
-        Dim f7 = MyProject.Forms.Form7
-        f7.Show()
-        Activated(f7)
+        Dim f7 = UI.Form7Shown()
         f7.Option1(3).Checked = True
         f7.Option1(5).Checked = True
         f7.Option1(8).Checked = True
@@ -26,17 +24,8 @@ Public Class Form14AutoTests
         Return f7
     End Function
 
-    ' Command64 behind the licence check, the licence state set as a licensed start leaves it.
     Private Shared Sub Calculate(ByVal f7 As rasst.Form7)
-        Dim demo = rasst.Module1.b_demo
-        Try
-            rasst.Module1.b_demo = False
-            rasst.Module1.sys1 = "x" : rasst.Module1.sys99 = "" : rasst.Module1.dsyss = 0
-            rasst.Module1.dsys4 = 4 : rasst.Module1.dsys5 = 5 : rasst.Module1.dsys6 = 1 : rasst.Module1.dsys7 = 4
-            f7.Command64.PerformClick()
-        Finally
-            rasst.Module1.b_demo = demo
-        End Try
+        UI.Licensed(Sub() f7.Command64.PerformClick())
     End Sub
 
     ' The «Авто» boxes a test ticks are unticked again, so other tests' inputs stay as typed.
@@ -75,12 +64,11 @@ Public Class Form14AutoTests
                        f12.Command3.PerformClick()
                        Dim f14 = MyProject.Forms.Form14
                        Activated(f14)
-                       For Each i As Short In New Short() {0, 1, 4, 9, 16, 17, 21}
+                       For Each i As Short In New Short() {0, 1, 4, 9, 17, 21}
                            f14.Check37(i).CheckState = CheckState.Checked
                        Next
                        f14.Check36(25).CheckState = CheckState.Checked
                        f14.Text7(10).Text = "230"
-                       f14.Text7(16).Text = "600"
                        f14.Text39(24).Text = "0"
                        f14.Text39(26).Text = "0"
                        f14.Close()
@@ -124,8 +112,7 @@ Public Class Form14AutoTests
                        Assert.Equal("88.0", f14.Text36(4).Text)
                        ' Metal tiles: (60 + 100) * 1.15
                        Assert.Equal("184.0", f14.Text36(9).Text)
-                       ' Steps: 20 * 0.75 / 1.25 / 0.3; landings 20 * 0.25
-                       Assert.Equal("40", f14.Text36(16).Text)
+                       ' Landings: 20 * 0.25
                        Assert.Equal("5.0", f14.Text36(17).Text)
                        ' Rough plaster: slag walls 200 + both sides of brick internal walls 2 * 60;
                        ' plasterboard partitions are not plastered
@@ -134,18 +121,16 @@ Public Class Form14AutoTests
                        Assert.Equal("400.0", f11.Text1(1).Text)
                        ' Framed plasterboard: 200 + 2 * 60, plasterboard partitions left out
                        Assert.Equal("320.0", f11.Text1(3).Text)
-                       ' Crane: 72 / 1.2 / 6 = 10 slabs at 15 min; loader: 500 m3 / 10
+                       ' Crane: 72 / 1.2 / 6 = 10 slabs at 15 min
                        Assert.Equal("2.5", f8.T11(0).Text)
-                       Assert.Equal("50.0", f8.T11(1).Text)
                        ' Foreman: 60000 per 1000 m3 * 500 / 1000
                        Assert.Equal("30000", f14.Text39(25).Text)
 
                        Calculate(f7)
                        Dim t = MyProject.Forms.Form5.t1.Text
                        Dim total = f7.Label52.Text
-                       ' 184 * 230 = 42320; 40 * 600 = 24000; 320 * 100 = 32000; 2.5 * 1500 = 3750
+                       ' 184 * 230 = 42320; 320 * 100 = 32000; 2.5 * 1500 = 3750
                        Assert.Contains(" Металлочерепица:......184м2 * 230руб/м2 = 42320.0руб", t)
-                       Assert.Contains(" Сборные ж/б ступени:......40шт * 600руб/шт = 24000.0руб", t)
                        Assert.Contains(" Черновая штукатурка стен:......320м2 * 100руб/м2 = 32000.0руб", t)
                        Assert.Contains(" Зарплата прораба:......30000руб", t)
                        Assert.Contains(" Работа крана:......3ч * 1500руб/ч = 3750.0руб", t)

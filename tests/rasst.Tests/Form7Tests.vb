@@ -6,11 +6,10 @@ Public Class Form7Tests
     <Fact>
     Public Sub Command64ReportsMaterialsLabourAndTotalFromTheInputs()
         UI.Run(Sub()
-                   Dim f7 = MyProject.Forms.Form7
+                   Dim f7 = UI.Form7Shown()
                    Dim f8 = MyProject.Forms.Form8
                    Dim f12 = MyProject.Forms.Form12
                    EmptyQuantities()
-                   f7.Show()
                    ' Walls: 100 m2 of external walls, plastered; floor: 72 m2 of precast slabs; roof: 120 m2 pitched.
                    f7.Text1(11).Text = "100"
                    f7.Check2(40).CheckState = CheckState.Checked
@@ -29,15 +28,7 @@ Public Class Form7Tests
                    f8.T1(9).Text = "1450"
                    f8.T1(15).Text = "280"
                    f8.Command4.PerformClick()
-                   Dim demo = rasst.Module1.b_demo
-                   Try
-                       rasst.Module1.b_demo = False
-                       rasst.Module1.sys1 = "x" : rasst.Module1.sys99 = "" : rasst.Module1.dsyss = 0
-                       rasst.Module1.dsys4 = 4 : rasst.Module1.dsys5 = 5 : rasst.Module1.dsys6 = 1 : rasst.Module1.dsys7 = 4
-                       f7.Command64.PerformClick()
-                   Finally
-                       rasst.Module1.b_demo = demo
-                   End Try
+                   UI.Licensed(Sub() f7.Command64.PerformClick())
                    Dim report = MyProject.Forms.Form5.t1.Text
                    ' 8.5 × 2500 = 21250; 72 × 1300 = 93600
                    Assert.Contains(" Шлакоблок (стены):......8.5м3 * 2500руб/м3 = 21250.0руб", report)
@@ -56,17 +47,9 @@ Public Class Form7Tests
     <Fact>
     Public Sub Command64RefusesInDemoMode()
         UI.Run(Sub()
-                   Dim f7 = MyProject.Forms.Form7
-                   f7.Show()
+                   Dim f7 = UI.Form7Shown()
                    f7.Label52.Text = "220"
-                   Dim demo = rasst.Module1.b_demo
-                   Dim shown As List(Of String)
-                   Try
-                       rasst.Module1.b_demo = True
-                       shown = MessageBoxes.Answer(Sub() f7.Command64.PerformClick())
-                   Finally
-                       rasst.Module1.b_demo = demo
-                   End Try
+                   Dim shown = MessageBoxes.Answer(Sub() f7.Command64.PerformClick())
                    Assert.Equal({"Деморежим: Расчет стоимости строительства надземной части здания в деморежиме не доступен."}, shown)
                    Assert.Equal("0", f7.Label52.Text)
                    f7.Command56.PerformClick()
@@ -112,8 +95,7 @@ Public Class Form7Tests
     <Fact>
     Public Sub ClosingForm8OrForm12ReEnablesForm7()
         UI.Run(Sub()
-                   Dim f7 = MyProject.Forms.Form7
-                   f7.Show()
+                   Dim f7 = UI.Form7Shown()
                    f7.Command59.PerformClick()
                    Assert.False(f7.Enabled)
                    MyProject.Forms.Form8.Close()

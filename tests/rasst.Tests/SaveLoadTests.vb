@@ -2,18 +2,10 @@ Imports rasst.My
 
 ' Command59 saves the whole calculation to a .rss file and Command58 loads it back.
 Public Class SaveLoadTests
-    Private Shared Function Started() As rasst.Form1
-        Dim f = MyProject.Forms.Form1
-        f.Show()
-        f.Activate()
-        Assert.True(UI.WaitFor(Function() rasst.Module1.b_demo, 60))
-        Return f
-    End Function
-
     <Fact>
     Public Sub SavedCalculationLoadsBackWithItsSelectionsAndTotal()
         UI.Run(Sub()
-                   Dim f = Started()
+                   Dim f = UI.StartedInDemoMode()
                    Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".rss")
                    UI.Click(f.Image1)
                    f.Text5.Text = "8"
@@ -59,7 +51,7 @@ Public Class SaveLoadTests
     <Fact>
     Public Sub CancelledSaveWritesNothing()
         UI.Run(Sub()
-                   Dim f = Started()
+                   Dim f = UI.StartedInDemoMode()
                    Dim path = IO.Path.GetTempFileName()
                    f.getfileSave.FileName = path
                    MessageBoxes.Answer(Sub() f.Command59.PerformClick(), DialogResult.Cancel)

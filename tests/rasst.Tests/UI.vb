@@ -39,6 +39,41 @@ Friend Module UI
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
     End Sub
 
+    ' Form1 as the program's start leaves it: shown, activated, and the start-up's key check ended
+    ' with the demo verdict. The pointer is kept off the forms: "Расчет" shows Form2 and waits for
+    ' its activation, and Form2 hides itself on a mouse move during that wait (Form2.3.vb:341-378);
+    ' under X the move that its appearing under the pointer gives can come first.
+    Public Function StartedInDemoMode() As rasst.Form1
+        Cursor.Position = New Drawing.Point(0, 0)
+        Dim f = rasst.My.MyProject.Forms.Form1
+        f.Show()
+        f.Activate()
+        Assert.True(WaitFor(Function() rasst.Module1.b_demo, 60))
+        Return f
+    End Function
+
+    ' Form7 as Form1's Command20 shows it, activated.
+    Public Function Form7Shown() As rasst.Form7
+        StartedInDemoMode().Command20.PerformClick()
+        Dim f7 = rasst.My.MyProject.Forms.Form7
+        Assert.True(WaitFor(Function() Form.ActiveForm Is f7, 10))
+        Return f7
+    End Function
+
+    ' Runs the action behind the licence check, with the state that a registered copy's start-up
+    ' leaves, set here and never through a key; demo mode comes back after it.
+    Public Sub Licensed(ByVal action As Action)
+        Assert.True(rasst.Module1.b_demo)
+        rasst.Module1.b_demo = False
+        rasst.Module1.sys1 = "x" : rasst.Module1.sys99 = "" : rasst.Module1.dsyss = 0
+        rasst.Module1.dsys4 = 4 : rasst.Module1.dsys5 = 5 : rasst.Module1.dsys6 = 1 : rasst.Module1.dsys7 = 4
+        Try
+            action()
+        Finally
+            rasst.Module1.b_demo = True
+        End Try
+    End Sub
+
     ' Pumps the program's messages (its timers among them) until the condition holds or the time is up.
     Public Function WaitFor(ByVal condition As Func(Of Boolean), ByVal seconds As Integer) As Boolean
         Dim until As Date = Now.AddSeconds(seconds)
