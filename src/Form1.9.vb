@@ -116,7 +116,7 @@ Partial Friend Class Form1
 			getfileSave.Filter = "Фаилы (*.pkl)|*.pkl"
 			getfileOpen.FileName = sn & "_RS_2.1.4"
 			getfileSave.FileName = sn & "_RS_2.1.4"
-			getfileSave.ShowDialog()
+			If getfileSave.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 			getfileOpen.FileName = getfileSave.FileName
 			Dim nf As String
 			nf = getfileOpen.FileName

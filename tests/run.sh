@@ -11,4 +11,4 @@ $SUDO mono stubs/Registry/bin/Debug/net48/seed-registry.exe
 dotnet build tests/rasst.Tests -v q
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 MONO_IOMAP=all timeout 1800 xvfb-run -a -s "-screen 0 1280x1024x24" \
-  sh -c "openbox & sleep 1; mono '$runner' tests/rasst.Tests/bin/Debug/net48/rasst.Tests.dll -noappdomain"
+  sh -c "openbox & sleep 1; mono '$runner' tests/rasst.Tests/bin/Debug/net48/rasst.Tests.dll"

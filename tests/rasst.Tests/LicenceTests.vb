@@ -42,8 +42,23 @@ Public Class LicenceTests
     Public Sub DemoCapClampsStripLength()
         UI.Run(Sub()
                    Dim f = UI.StartedInDemoMode()
+                   Dim before = MessageBoxes.All.Count
                    f.Text5.Text = "25"
                    Assert.Equal(" 10", f.Text5.Text)
+                   Assert.True(UI.WaitFor(Function() MessageBoxes.All.Count > before, 5))
+                   Assert.Equal("Сообщение программы: Программа работает в демонстрационном режиме !", MessageBoxes.All(before))
+               End Sub)
+    End Sub
+    <Fact>
+    Public Sub RequestKeyIsShownAndCancelledSaveWritesNoFile()
+        UI.Run(Sub()
+                   Dim f = UI.StartedInDemoMode()
+                   Dim shown = MessageBoxes.Answer(Sub() UI.Click(f.m_kl_ish), DialogResult.OK, DialogResult.Yes, DialogResult.Cancel)
+                   Assert.StartsWith("Ключ: Key: RS_2.1.4* ", shown(0))
+                   Assert.Contains("HD(s): ", shown(0))
+                   Assert.Equal("Параметры ключа: Сохранить параметры ключа в файл на диск ?", shown(1))
+                   ' The name the dialog offers, which a cancelled dialog keeps.
+                   Assert.False(IO.File.Exists(f.getfileSave.FileName))
                End Sub)
     End Sub
 End Class

@@ -7,31 +7,50 @@ Imports System.Threading
 ' own start does.
 Friend Module UI
     Private host As Control
+    Private pump As Thread
+    Private stopping As Boolean
+    ' What the program's handlers threw while the messages were pumped.
+    Private ReadOnly thrown As New List(Of Exception)
 
     Public Sub Run(ByVal action As Action)
         If host Is Nothing Then
             Dim ready As New ManualResetEvent(False)
-            Dim t As New Thread(Sub()
-                                    host = New Control()
-                                    host.CreateControl()
-                                    MessageBoxes.Watch()
-                                    ready.Set()
-                                    Application.Run()
-                                End Sub)
-            t.SetApartmentState(ApartmentState.STA)
-            t.IsBackground = True
-            t.Start()
+            pump = New Thread(Sub()
+                                  AddHandler Application.ThreadException, Sub(sender, e) thrown.Add(e.Exception)
+                                  host = New Control()
+                                  host.CreateControl()
+                                  MessageBoxes.Watch()
+                                  ready.Set()
+                                  ' Pumped until the run ends, so that the runner never has to abort
+                                  ' this thread inside Mono's X11 code.
+                                  While Not stopping
+                                      Application.DoEvents()
+                                      Thread.Sleep(5)
+                                  End While
+                              End Sub)
+            pump.SetApartmentState(ApartmentState.STA)
+            pump.IsBackground = True
+            pump.Start()
             ready.WaitOne()
+            AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf StopPump
+            AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf StopPump
         End If
         Dim failure As Exception = Nothing
         host.Invoke(Sub()
                         Try
                             action()
+                            If thrown.Count > 0 Then failure = thrown(0)
                         Catch ex As Exception
                             failure = ex
                         End Try
+                        thrown.Clear()
                     End Sub)
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    Private Sub StopPump(ByVal sender As Object, ByVal e As EventArgs)
+        stopping = True
+        pump.Join(5000)
     End Sub
 
     ' A click on a control that has no PerformClick (a label, a picture), as the mouse gives it.
@@ -49,14 +68,22 @@ Friend Module UI
         f.Show()
         f.Activate()
         Assert.True(WaitFor(Function() rasst.Module1.b_demo, 60))
+        Activated(f)
         Return f
     End Function
+
+    ' Waits for the window manager's activation of a shown form, which sets the form's
+    ' IsInitializing, the gate of its change handlers.
+    Public Sub Activated(ByVal f As Form)
+        Dim gate = f.GetType().GetField("IsInitializing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Assert.True(WaitFor(Function() CBool(gate.GetValue(f)), 10))
+    End Sub
 
     ' Form7 as Form1's Command20 shows it, activated.
     Public Function Form7Shown() As rasst.Form7
         StartedInDemoMode().Command20.PerformClick()
         Dim f7 = rasst.My.MyProject.Forms.Form7
-        Assert.True(WaitFor(Function() Form.ActiveForm Is f7, 10))
+        Activated(f7)
         Return f7
     End Function
 
@@ -86,11 +113,18 @@ Friend Module UI
 End Module
 
 ' Answers every message box and file dialog that the program shows, as a user would: with the
-' button that the running Answer asks for, else OK. All keeps the title and text of each message.
+' buttons that the running Answer asks for, one each, the last for all that follow; else OK. All
+' keeps the title and text of each message.
 Friend Module MessageBoxes
     Public ReadOnly All As New List(Of String)
     Private ReadOnly shown As New List(Of String)
-    Private button As DialogResult = DialogResult.OK
+    Private ReadOnly buttons As New Queue(Of DialogResult)
+
+    Private Function NextButton() As DialogResult
+        If buttons.Count = 0 Then Return DialogResult.OK
+        If buttons.Count = 1 Then Return buttons.Peek()
+        Return buttons.Dequeue()
+    End Function
 
     Friend Sub Watch()
         Dim watcher As New System.Windows.Forms.Timer With {.Interval = 50}
@@ -101,9 +135,10 @@ Friend Module MessageBoxes
                                              Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                                              shown.Add(f.Text & ": " & CStr(text.GetValue(f)))
                                              All.Add(shown(shown.Count - 1))
-                                             f.DialogResult = button
+                                             f.DialogResult = NextButton()
                                          ElseIf f.GetType().Name = "DialogForm" Then
                                              ' A file dialog: its own Save/Open button takes the file name that the test set before.
+                                             Dim button = NextButton()
                                              If button = DialogResult.Cancel Then f.DialogResult = button Else f.AcceptButton.PerformClick()
                                          End If
                                      Next
@@ -111,13 +146,15 @@ Friend Module MessageBoxes
         watcher.Start()
     End Sub
 
-    Public Function Answer(ByVal action As Action, Optional ByVal answerWith As DialogResult = DialogResult.OK) As List(Of String)
+    Public Function Answer(ByVal action As Action, ByVal ParamArray answers() As DialogResult) As List(Of String)
         shown.Clear()
-        button = answerWith
+        For Each a In answers
+            buttons.Enqueue(a)
+        Next
         Try
             action()
         Finally
-            button = DialogResult.OK
+            buttons.Clear()
         End Try
         Return New List(Of String)(shown)
     End Function
