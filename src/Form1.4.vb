@@ -188,10 +188,11 @@ llll: Call Check12_CheckStateChanged(Check12, New System.EventArgs())
 		measure = "(м3) - "
 		Form5.t1.Text = Form5.t1.Text & dicttext & Form2.Text36(1).Text & measure & VB6.Format(summa1, "##,##0") & " руб" & vbNewLine
 		summa5 = summa5 + summa1
-		summa1 = Val(Text24.Text) * (Val(Form2.Text36(7).Text) / 2.4 / 0.36 + Val(Form2.Text36(29).Text) + Val(Text8.Text))
+		' Beams (Text8) are mounted only where they are priced, under isolated foundations (Frame13).
+		summa1 = Val(Text24.Text) * (Val(Form2.Text36(7).Text) / 2.4 / 0.36 + Val(Form2.Text36(29).Text) + IIf(Frame13.Enabled, Val(Text8.Text), 0))
 		dicttext = " Монтаж сборных элементов............"
 		measure = "(шт) - "
-		Form5.t1.Text = Form5.t1.Text & dicttext & VB6.Format(Val(Form2.Text36(7).Text) / 2.4 / 0.36 + Val(Form2.Text36(29).Text) + Val(Text8.Text), "0") & measure & VB6.Format(summa1, "##,##0") & " руб" & vbNewLine
+		Form5.t1.Text = Form5.t1.Text & dicttext & VB6.Format(Val(Form2.Text36(7).Text) / 2.4 / 0.36 + Val(Form2.Text36(29).Text) + IIf(Frame13.Enabled, Val(Text8.Text), 0), "0") & measure & VB6.Format(summa1, "##,##0") & " руб" & vbNewLine
 		summa5 = summa5 + summa1
 		summa1 = Val(Text23.Text) * Val(Form2.Text36(9).Text) / 1.25
 		dicttext = " Обмазка битумом.............................."
