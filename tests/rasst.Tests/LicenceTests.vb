@@ -3,18 +3,10 @@ Imports rasst.My
 ' The start-up's key check on this machine (an unregistered copy), the response-key path and
 ' the demo caps.
 Public Class LicenceTests
-    Private Shared Function StartedInDemoMode() As rasst.Form1
-        Dim f = MyProject.Forms.Form1
-        f.Show()
-        f.Activate()
-        Assert.True(UI.WaitFor(Function() rasst.Module1.b_demo, 60))
-        Return f
-    End Function
-
     <Fact>
     Public Sub StartUpEndsInDemoMode()
         UI.Run(Sub()
-                   Dim f = StartedInDemoMode()
+                   Dim f = UI.StartedInDemoMode()
                    Assert.Contains("Сообщение программы: Программа работает в демонстрационном режиме !", MessageBoxes.All)
                    Assert.Equal(-1.0, rasst.Module1.dsys1)
                    Assert.Equal(4.0, rasst.Module1.dsys4)
@@ -26,7 +18,7 @@ Public Class LicenceTests
     <Fact>
     Public Sub TypedResponseCodeIsRefused()
         UI.Run(Sub()
-                   Dim f = StartedInDemoMode()
+                   Dim f = UI.StartedInDemoMode()
                    Dim shown = MessageBoxes.Answer(Sub() UI.Click(f.m_kl_loc), DialogResult.Yes)
                    Assert.True(f.Frame5.Visible)
                    f.Text34.Focus()
@@ -49,7 +41,7 @@ Public Class LicenceTests
     <Fact>
     Public Sub DemoCapClampsStripLength()
         UI.Run(Sub()
-                   Dim f = StartedInDemoMode()
+                   Dim f = UI.StartedInDemoMode()
                    f.Text5.Text = "25"
                    Assert.Equal(" 10", f.Text5.Text)
                End Sub)

@@ -48,6 +48,19 @@ Friend Module UI
         End While
         Return condition()
     End Function
+
+    ' Form1 as the program's start leaves it: shown, activated, and the start-up's key check ended
+    ' with the demo verdict. The pointer is kept off the forms: "Расчет" shows Form2 and waits for
+    ' its activation, and Form2 hides itself on a mouse move during that wait (Form2.3.vb:341-378);
+    ' under X the move that its appearing under the pointer gives can come first.
+    Public Function StartedInDemoMode() As rasst.Form1
+        Cursor.Position = New Drawing.Point(0, 0)
+        Dim f = rasst.My.MyProject.Forms.Form1
+        f.Show()
+        f.Activate()
+        Assert.True(WaitFor(Function() rasst.Module1.b_demo, 60))
+        Return f
+    End Function
 End Module
 
 ' Answers every message box that the program shows, as a user would: with the button that the
