@@ -18,35 +18,11 @@ Public Class Form1Tests
     ' given "Авто" boxes there and closes it.
     Private Shared Sub AutoMaterials(ByVal f As rasst.Form1, ByVal ParamArray indexes() As Integer)
         Dim f2 = MyProject.Forms.Form2
-        Opens(f2, f.Command33)
+        UI.Opens(f2, f.Command33)
         For Each i In indexes
             Auto(f2.Check36(i))
         Next
         f2.Close()
-    End Sub
-
-    ' Runs the action and waits until it activates the window (whose change handlers act only from
-    ' then on); False if no activation comes within the time.
-    Private Shared Function Activates(ByVal window As Form, ByVal action As Action, ByVal seconds As Integer) As Boolean
-        Dim activated As Boolean
-        Dim handler As EventHandler = Sub() activated = True
-        AddHandler window.Activated, handler
-        action()
-        Activates = UI.WaitFor(Function() activated, seconds)
-        RemoveHandler window.Activated, handler
-    End Function
-
-    ' A user's press: the click activates the button's window (no event comes where it already was
-    ' the active one), then the button acts.
-    Private Shared Sub Press(ByVal button As Button)
-        Dim owner = button.FindForm()
-        Activates(owner, Sub() owner.Activate(), 1)
-        button.PerformClick()
-    End Sub
-
-    ' Presses the button and waits, as the user does, until the window it shows is activated.
-    Private Shared Sub Opens(ByVal window As Form, ByVal button As Button)
-        Assert.True(Activates(window, Sub() Press(button), 10))
     End Sub
 
     ' A strip 10 m long, 400 mm wide and 500 mm high, with no cushion.
@@ -68,7 +44,7 @@ Public Class Form1Tests
                    Auto(f.Check2, f.Check5, f.Check15, f.Check16, f.Check17, f.Check24, f.Check25, f.Check26,
                         f.Check11, f.Check12, f.Check13, f.Check14, f.Check18, f.Check19, f.Check20, f.Check21, f.Check22, f.Check23)
                    AutoMaterials(f, Enumerable.Range(0, 30).ToArray())
-                   Assert.Empty(MessageBoxes.Answer(Sub() Press(f.Command39)))
+                   Assert.Empty(MessageBoxes.Answer(Sub() UI.Press(f.Command39)))
                    ' Strip of FBS blocks, L = 10 m, 400 x 500 mm, no cushion, no earthworks.
                    ' Materials (Form2.2.vb cases 0, 7, 8, 9): щебень 10·(0.4+0.2)·0.1 = 0.6 → 1 м3 · 450 = 450;
                    '   ФБС 10·0.4·0.5·0.966 = 1.93 → 2 м3 · 3300 = 6600; рулон 10·0.5·1.05 = 5.25 → 5 м2 · 86
@@ -110,7 +86,7 @@ Public Class Form1Tests
                    Strip(f)
                    f.Text32.Text = "400"
                    MyProject.Forms.Form5.t1.Text = ""
-                   Dim shown = MessageBoxes.Answer(Sub() Press(f.Command57))
+                   Dim shown = MessageBoxes.Answer(Sub() UI.Press(f.Command57))
                    Assert.Equal({"Исходные данные: Ширина подушки должна быть больше ширины ленты!"}, shown)
                    Assert.False(MyProject.Forms.Form5.Visible)
                    Assert.Equal("", MyProject.Forms.Form5.t1.Text)
@@ -125,7 +101,7 @@ Public Class Form1Tests
                    UI.Click(f.Image1)
                    Strip(f)
                    Dim f5 = MyProject.Forms.Form5
-                   Opens(f5, f.Command57)
+                   UI.Opens(f5, f.Command57)
                    Assert.True(f5.Visible)
                    Assert.StartsWith(vbNewLine & " РАСЧЕТ СТОИМОСТИ СТРОИТЕЛЬСТВА НУЛЕВОГО ЦИКЛА", f5.t1.Text)
                    Assert.False(f.Enabled)
@@ -141,7 +117,7 @@ Public Class Form1Tests
                    Dim f = UI.StartedInDemoMode()
                    f.Combo4.SelectedIndex = f.Combo4.FindStringExact("Магнитогорск")
                    Dim f3 = MyProject.Forms.Form3
-                   Opens(f3, f.Command35)
+                   UI.Opens(f3, f.Command35)
                    Assert.True(f3.Visible)
                    Assert.False(f.Enabled)
                    f3.Close()
@@ -156,7 +132,7 @@ Public Class Form1Tests
                    UI.Click(f.Image5)
                    Strip(f)
                    Dim f2 = MyProject.Forms.Form2
-                   Opens(f2, f.Command33)
+                   UI.Opens(f2, f.Command33)
                    Assert.True(f2.Visible)
                    Assert.False(f.Enabled)
                    Assert.Equal(" 2", f.Text29.Text)
@@ -196,7 +172,7 @@ Public Class Form1Tests
                    Auto(f.Check11, f.Check18, f.Check19, f.Check20, f.Check21, f.Check22, f.Check23)
                    f.Combo5.SelectedIndex = f.Combo5.FindStringExact("СтройПример")
                    Dim f4 = MyProject.Forms.Form4
-                   Opens(f4, f.Command19)
+                   UI.Opens(f4, f.Command19)
                    Assert.True(f4.Visible)
                    Assert.False(f.Enabled)
                    f4.Text28.Text = "100"
@@ -206,13 +182,13 @@ Public Class Form1Tests
                    f4.Text24.Text = "500"
                    f4.Text23.Text = "50"
                    f4.Text22.Text = "30"
-                   Press(f4.Command13)
+                   UI.Press(f4.Command13)
                    Assert.False(f4.Visible)
                    Assert.True(f.Enabled)
-                   Press(f.Command8)
+                   UI.Press(f.Command8)
                    Assert.Equal({"30", "50", "500", "1000", "20", "10", "100"}, {f.Text22.Text, f.Text23.Text, f.Text24.Text, f.Text25.Text, f.Text26.Text, f.Text27.Text, f.Text28.Text})
                    Assert.All({f.Check11, f.Check18, f.Check19, f.Check20, f.Check21, f.Check22, f.Check23}, Sub(c) Assert.Equal(CheckState.Unchecked, c.CheckState))
-                   Press(f.Command39)
+                   UI.Press(f.Command39)
                    ' The company's rates times the quantities typed above: 100·1 = 100; 10·4 = 40; 20·4 = 80;
                    ' 1000·2 = 2000; 500·(0/2.4/0.36 + 2 cushions) = 1000; 50·10/1.25 = 400; 30·5 = 150; 3770.
                    Assert.Contains(" Работа:" & vbNewLine & vbNewLine &
@@ -232,10 +208,10 @@ Public Class Form1Tests
         UI.Run(Sub()
                    Dim f = UI.StartedInDemoMode()
                    Dim f6 = MyProject.Forms.Form6
-                   Opens(f6, f.Command40)
+                   UI.Opens(f6, f.Command40)
                    Assert.True(f6.Visible)
                    Assert.True(f.Enabled)
-                   Press(f6.Command1)
+                   UI.Press(f6.Command1)
                    Assert.False(f6.Visible)
                End Sub)
     End Sub
@@ -243,12 +219,11 @@ Public Class Form1Tests
     <Fact>
     Public Sub AboveGroundPartOpensAndReturns()
         UI.Run(Sub()
-                   Dim f = UI.StartedInDemoMode()
-                   Dim f7 = MyProject.Forms.Form7
-                   Opens(f7, f.Command20)
+                   Dim f7 = UI.Form7Shown()
+                   Dim f = MyProject.Forms.Form1
                    Assert.True(f7.Visible)
                    Assert.False(f.Visible)
-                   Press(f7.Command56)
+                   UI.Press(f7.Command56)
                    Assert.False(f7.Visible)
                    Assert.True(f.Visible)
                End Sub)
@@ -269,7 +244,7 @@ Public Class Form1Tests
                    Assert.Equal("1500", f.Text20.Text)
                    Assert.Equal("6", f.Text16.Text)
                    AutoMaterials(f, 16)
-                   Press(f.Command39)
+                   UI.Press(f.Command39)
                    ' Piles 6 · 6000 (Form3.Text27(6)) = 36000; pile driver 6 · 1500 = 9000.
                    Assert.Contains(" Сваи.............................................6(шт) - 36,000 руб", MyProject.Forms.Form5.t1.Text)
                    Assert.Contains(" Копер................6(ч) - 9,000 руб", MyProject.Forms.Form5.t1.Text)
@@ -286,7 +261,7 @@ Public Class Form1Tests
                    f.Check1.CheckState = CheckState.Checked
                    Strip(f)
                    Auto(f.Check29, f.Check8)
-                   Press(f.Command39)
+                   UI.Press(f.Command39)
                    ' Bored piles 10/2 + 1 = 6 at the city's drilling 600 руб (Form3.Text13): 3600.
                    Assert.Contains(" Работа бурмашины ..............3,600 руб", MyProject.Forms.Form5.t1.Text)
                    Assert.DoesNotContain("Сваи", MyProject.Forms.Form5.t1.Text)
@@ -303,14 +278,14 @@ Public Class Form1Tests
                    f.Text1.Text = "4"
                    Auto(f.Check32)
                    AutoMaterials(f, 7, 17, 29)
-                   Press(f.Command39)
+                   UI.Press(f.Command39)
                    ' One beam per foundation: 4 · 6000 (Form3.Text27(7)) = 24000, and 4 elements to mount.
                    Assert.Contains(" Фундам. балки ........................4(шт) - 24,000 руб", MyProject.Forms.Form5.t1.Text)
                    Assert.Contains(" Монтаж сборных элементов............4(шт)", MyProject.Forms.Form5.t1.Text)
                    ' Back to the strip of blocks: the 4 beams stay in Text8 but no longer count; the FBS
                    ' blocks 10·0.4·0.5·0.966 = 1.93 → 2 м3 are 2/2.4/0.36 = 2.31 → 2 elements.
                    UI.Click(f.Image1)
-                   Press(f.Command39)
+                   UI.Press(f.Command39)
                    Assert.DoesNotContain("Фундам. балки", MyProject.Forms.Form5.t1.Text)
                    Assert.Contains(" Монтаж сборных элементов............2(шт)", MyProject.Forms.Form5.t1.Text)
                End Sub)

@@ -18,10 +18,10 @@ Public Class SaveLoadTests
                    MyProject.Forms.Form8.T1(9).Text = "1450"
                    MyProject.Forms.Form12.Text36(14).Text = "8.5"
                    MyProject.Forms.Form12.Text37(14).Text = "2500"
-                   f.Command39.PerformClick()
+                   UI.Press(f.Command39)
                    Dim total = f.Label43.Text
                    f.getfileSave.FileName = path
-                   MessageBoxes.Answer(Sub() f.Command59.PerformClick())
+                   MessageBoxes.Answer(Sub() UI.Press(f.Command59))
                    Assert.True(IO.File.Exists(path))
 
                    ' Another calculation in its place, in forms as new as a restart gives.
@@ -32,7 +32,7 @@ Public Class SaveLoadTests
                    f.Combo5.SelectedIndex = 0
                    MyProject.Forms.Form7.Text1(11).Text = "0"
                    f.getfileOpen.FileName = path
-                   MessageBoxes.Answer(Sub() f.Command58.PerformClick())
+                   MessageBoxes.Answer(Sub() UI.Press(f.Command58))
 
                    Assert.Equal("8", f.Text5.Text)
                    Assert.Equal(0, f.Combo13.SelectedIndex)
@@ -42,7 +42,7 @@ Public Class SaveLoadTests
                    Assert.Equal("1450", MyProject.Forms.Form8.T1(9).Text)
                    Assert.Equal("8.5", MyProject.Forms.Form12.Text36(14).Text)
                    Assert.Equal("2500", MyProject.Forms.Form12.Text37(14).Text)
-                   f.Command39.PerformClick()
+                   UI.Press(f.Command39)
                    Assert.Equal(total, f.Label43.Text)
                    IO.File.Delete(path)
                End Sub)
@@ -54,7 +54,7 @@ Public Class SaveLoadTests
                    Dim f = UI.StartedInDemoMode()
                    Dim path = IO.Path.GetTempFileName()
                    f.getfileSave.FileName = path
-                   MessageBoxes.Answer(Sub() f.Command59.PerformClick(), DialogResult.Cancel)
+                   MessageBoxes.Answer(Sub() UI.Press(f.Command59), DialogResult.Cancel)
                    Assert.Equal(0, New IO.FileInfo(path).Length)
                    IO.File.Delete(path)
                End Sub)

@@ -87,6 +87,30 @@ Friend Module UI
         Return f7
     End Function
 
+    ' Runs the action and waits until it activates the window (whose change handlers act only from
+    ' then on); False if no activation comes within the time.
+    Public Function Activates(ByVal window As Form, ByVal action As Action, ByVal seconds As Integer) As Boolean
+        Dim activated As Boolean
+        Dim handler As EventHandler = Sub() activated = True
+        AddHandler window.Activated, handler
+        action()
+        Activates = UI.WaitFor(Function() activated, seconds)
+        RemoveHandler window.Activated, handler
+    End Function
+
+    ' A user's press: the click activates the button's window (no event comes where it already was
+    ' the active one), then the button acts.
+    Public Sub Press(ByVal button As Button)
+        Dim owner = button.FindForm()
+        Activates(owner, Sub() owner.Activate(), 1)
+        button.PerformClick()
+    End Sub
+
+    ' Presses the button and waits, as the user does, until the window it shows is activated.
+    Public Sub Opens(ByVal window As Form, ByVal button As Button)
+        Assert.True(Activates(window, Sub() Press(button), 10))
+    End Sub
+
     ' Runs the action behind the licence check, with the state that a registered copy's start-up
     ' leaves, set here and never through a key; demo mode comes back after it.
     Public Sub Licensed(ByVal action As Action)
