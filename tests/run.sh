@@ -7,7 +7,8 @@ SUDO=; [ "$(id -u)" = 0 ] || SUDO=sudo
 $SUDO apt-get update -q
 DEBIAN_FRONTEND=noninteractive $SUDO apt-get install -y -q mono-devel xvfb libgdiplus openbox
 dotnet build stubs/Registry -v q
-$SUDO mono stubs/Registry/bin/Debug/net48/seed-registry.exe
+export MONO_REGISTRY_PATH="$PWD/stubs/Registry/bin/registry"
+mono stubs/Registry/bin/Debug/net48/seed-registry.exe
 dotnet build tests/rasst.Tests -v q
 runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 MONO_IOMAP=all timeout 1800 xvfb-run -a -s "-screen 0 1280x1024x24" \
