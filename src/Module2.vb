@@ -173,8 +173,8 @@ Module Module2
 	' Form7.Text1: (11), (10), (9) external walls, internal walls, partitions, m2; (44) pitched roof,
 	' (45) flat roof, (46) mansard, m2; (48) roof and (49) mansard insulation, mm. Form7.Text2: volume, m3.
 
-	Private Sub Kr(ByVal i As Short, ByVal x As Double, Optional ByVal f As String = "0.0#")
-		If Form14.Check37(i).CheckState = System.Windows.Forms.CheckState.Checked Then Form14.Text36(i).Text = VB6.Format(x, f)
+	Private Sub Kr(ByVal i As Short, ByVal x As Double)
+		If Form14.Check37(i).CheckState = System.Windows.Forms.CheckState.Checked Then Form14.Text36(i).Text = VB6.Format(x, "0.0#")
 	End Sub
 
 	' Form14 help texts (Form14.3.vb): films take 5% overlap; a pitched roof (cold attic) counts 80%.

@@ -25,9 +25,7 @@ Public Class Form12AutoTests
         Next
     End Sub
 
-    ' Runs the test on the UI thread, then unticks Form12's «Авто» boxes for the other tests and lets
-    ' Form7 finish painting, so that no paint is in progress when the runner ends the UI thread
-    ' (under mono that hangs the run).
+    ' Runs the test on the UI thread, then unticks Form12's «Авто» boxes for the other tests.
     Private Shared Sub Run(ByVal action As Action)
         UI.Run(Sub()
                    Try
@@ -36,7 +34,6 @@ Public Class Form12AutoTests
                        For i As Short = 0 To 31
                            If i < 26 Or i > 28 Then MyProject.Forms.Form12.Check37(i).CheckState = CheckState.Unchecked
                        Next
-                       Application.DoEvents()
                    End Try
                End Sub)
     End Sub
