@@ -105,7 +105,6 @@ Partial Friend Class Form12
     Public WithEvents Label29 As System.Windows.Forms.Label
     Public WithEvents _Text36_31 As System.Windows.Forms.TextBox
     Public WithEvents _Check37_31 As System.Windows.Forms.CheckBox
-    Public WithEvents Command1 As System.Windows.Forms.Button
     Public WithEvents Frame4 As System.Windows.Forms.GroupBox
     Public WithEvents Label30 As System.Windows.Forms.Label
     Public WithEvents _Text37_0 As System.Windows.Forms.TextBox
@@ -200,7 +199,6 @@ Partial Friend Class Form12
     Public WithEvents Label60 As System.Windows.Forms.Label
     Public WithEvents _Text37_31 As System.Windows.Forms.TextBox
     Public WithEvents _Check38_31 As System.Windows.Forms.CheckBox
-    Public WithEvents Command2 As System.Windows.Forms.Button
     Public WithEvents Command3 As System.Windows.Forms.Button
     Public WithEvents Command4 As System.Windows.Forms.Button
     Public WithEvents Command5 As System.Windows.Forms.Button
@@ -300,7 +298,6 @@ Partial Friend Class Form12
         Me.Label29 = New System.Windows.Forms.Label()
         Me._Text36_31 = New System.Windows.Forms.TextBox()
         Me._Check37_31 = New System.Windows.Forms.CheckBox()
-        Me.Command1 = New System.Windows.Forms.Button()
         Me.Frame4 = New System.Windows.Forms.GroupBox()
         Me.Label30 = New System.Windows.Forms.Label()
         Me._Text37_0 = New System.Windows.Forms.TextBox()
@@ -395,7 +392,6 @@ Partial Friend Class Form12
         Me.Label60 = New System.Windows.Forms.Label()
         Me._Text37_31 = New System.Windows.Forms.TextBox()
         Me._Check38_31 = New System.Windows.Forms.CheckBox()
-        Me.Command2 = New System.Windows.Forms.Button()
         Me.Command3 = New System.Windows.Forms.Button()
         Me.Command4 = New System.Windows.Forms.Button()
         Me.Command5 = New System.Windows.Forms.Button()
@@ -1183,14 +1179,6 @@ Partial Friend Class Form12
         Me._Check37_31.Size = New System.Drawing.Size(53, 18)
         Me._Check37_31.TabIndex = 88
         Me._Check37_31.Text = "Авто"
-        Me.Frame3.Controls.Add(Me.Command1)
-        Me.Command1.BackColor = System.Drawing.Color.FromArgb(CType(CType(130, Byte), Integer), CType(CType(168, Byte), Integer), CType(CType(219, Byte), Integer))
-        Me.Command1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Command1.Location = New System.Drawing.Point(9, 630)
-        Me.Command1.Name = "Command1"
-        Me.Command1.Size = New System.Drawing.Size(70, 22)
-        Me.Command1.TabIndex = 89
-        Me.Command1.Text = "Все Авто"
         Me.Frame1.Controls.Add(Me.Frame4)
         Me.Frame4.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.Frame4.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
@@ -2007,14 +1995,6 @@ Partial Friend Class Form12
         Me._Check38_31.Size = New System.Drawing.Size(53, 18)
         Me._Check38_31.TabIndex = 183
         Me._Check38_31.Text = "Авто"
-        Me.Frame4.Controls.Add(Me.Command2)
-        Me.Command2.BackColor = System.Drawing.Color.FromArgb(CType(CType(130, Byte), Integer), CType(CType(168, Byte), Integer), CType(CType(219, Byte), Integer))
-        Me.Command2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Command2.Location = New System.Drawing.Point(9, 672)
-        Me.Command2.Name = "Command2"
-        Me.Command2.Size = New System.Drawing.Size(70, 22)
-        Me.Command2.TabIndex = 184
-        Me.Command2.Text = "Все Авто"
         Me.Frame1.Controls.Add(Me.Command3)
         Me.Command3.BackColor = System.Drawing.Color.FromArgb(CType(CType(130, Byte), Integer), CType(CType(168, Byte), Integer), CType(CType(219, Byte), Integer))
         Me.Command3.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))

@@ -64,32 +64,6 @@ Partial Friend Class Form12
 		End If
 	End Sub
 
-	''' <summary>
-	''' "Все Авто" for the quantities (0-25, 29-31): all ticked, or all unticked when box 0 is.
-	''' </summary>
-	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
-		Dim i As Short
-		Dim c As System.Windows.Forms.CheckState = System.Windows.Forms.CheckState.Checked
-		If Check37(0).CheckState = System.Windows.Forms.CheckState.Checked Then c = System.Windows.Forms.CheckState.Unchecked
-		For i = 0 To 31
-			If i = 26 Then i = 29
-			Check37(i).CheckState = c
-		Next i
-	End Sub
-
-	''' <summary>
-	''' "Все Авто" for the prices (0-24, 26-31), the direction decided by box 0.
-	''' </summary>
-	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
-		Dim i As Short
-		Dim c As System.Windows.Forms.CheckState = System.Windows.Forms.CheckState.Checked
-		If Check38(0).CheckState = System.Windows.Forms.CheckState.Checked Then c = System.Windows.Forms.CheckState.Unchecked
-		For i = 0 To 31
-			If i = 25 Then i = 26
-			Check38(i).CheckState = c
-		Next i
-	End Sub
-
 	' Form14 and Form16 re-enable this form when they close (Form14.3.vb, Form16.vb).
 	Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
 		Form14.Show()

@@ -163,7 +163,6 @@ Partial Friend Class Form8
     Public WithEvents Label46 As System.Windows.Forms.Label
     Public WithEvents _Text1_3 As System.Windows.Forms.TextBox
     Public WithEvents _Ch1_39 As System.Windows.Forms.CheckBox
-    Public WithEvents Command1 As System.Windows.Forms.Button
     Public WithEvents Command2 As System.Windows.Forms.Button
     Public WithEvents Command3 As System.Windows.Forms.Button
     Public WithEvents Command4 As System.Windows.Forms.Button
@@ -321,7 +320,6 @@ Partial Friend Class Form8
         Me.Label46 = New System.Windows.Forms.Label()
         Me._Text1_3 = New System.Windows.Forms.TextBox()
         Me._Ch1_39 = New System.Windows.Forms.CheckBox()
-        Me.Command1 = New System.Windows.Forms.Button()
         Me.Command2 = New System.Windows.Forms.Button()
         Me.Command3 = New System.Windows.Forms.Button()
         Me.Command4 = New System.Windows.Forms.Button()
@@ -1633,14 +1631,6 @@ Partial Friend Class Form8
         Me._Ch1_39.Size = New System.Drawing.Size(53, 18)
         Me._Ch1_39.TabIndex = 146
         Me._Ch1_39.Text = "Авто"
-        Me.Frame1.Controls.Add(Me.Command1)
-        Me.Command1.BackColor = System.Drawing.Color.FromArgb(CType(CType(130, Byte), Integer), CType(CType(168, Byte), Integer), CType(CType(219, Byte), Integer))
-        Me.Command1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        Me.Command1.Location = New System.Drawing.Point(9, 448)
-        Me.Command1.Name = "Command1"
-        Me.Command1.Size = New System.Drawing.Size(70, 22)
-        Me.Command1.TabIndex = 147
-        Me.Command1.Text = "Все Авто"
         Me.Frame1.Controls.Add(Me.Command2)
         Me.Command2.BackColor = System.Drawing.Color.FromArgb(CType(CType(130, Byte), Integer), CType(CType(168, Byte), Integer), CType(CType(219, Byte), Integer))
         Me.Command2.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))

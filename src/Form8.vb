@@ -43,18 +43,6 @@ Partial Friend Class Form8
 		End If
 	End Sub
 
-	''' <summary>
-	''' Ticks or unticks every "Авто" box, the direction decided by box 0.
-	''' </summary>
-	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
-		Dim i As Short
-		Dim c As System.Windows.Forms.CheckState = System.Windows.Forms.CheckState.Checked
-		If Ch1(0).CheckState = System.Windows.Forms.CheckState.Checked Then c = System.Windows.Forms.CheckState.Unchecked
-		For i = 0 To 44
-			Ch1(i).CheckState = c
-		Next i
-	End Sub
-
 	' The price windows re-enable this form when they close (Form16.vb, Form9.vb).
 	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
 		Form16.Show()

@@ -11,7 +11,7 @@ Module Module1
     Public skey, skey1 As String
     ' The program's working folder (ends in "\") and its install folder.
     Public stempdir_, sdir_ As String
-    Public dsys, dsys1, dsys2, dsys3, dsys4, dsys5, dsys6, dsys7, dsys8, dsys9 As Double
+    Public dsys, dsys1, dsys2, dsys3, dsys4, dsys5, dsys6, dsys7, dsys9 As Double
     Public dsyss, dsysss, dsys77, dvv As Double
     Public dott As Short
     Public b_demo As Boolean
@@ -36,13 +36,7 @@ Module Module1
 
     ' The board's serial number, "" where the host gives none.
     Public Function GetMotherBoardID() As String
-        GetMotherBoardID = WmiValue("Win32_BaseBoard", "SerialNumber")
-        If GetMotherBoardID = "" Then
-            Try
-                GetMotherBoardID = Trim(My.Computer.FileSystem.ReadAllText("/sys/class/dmi/id/board_serial"))
-            Catch
-            End Try
-        End If
+        Return WmiValue("Win32_BaseBoard", "SerialNumber")
     End Function
 
     ' The processor's identifier, "" where the host gives none.

@@ -129,15 +129,8 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
 
     Public Class ComboBoxArray
         Inherits BaseControlArray(Of ComboBox)
-        Public Event SelectedIndexChanged As EventHandler
         Public Sub New(ByVal container As IContainer)
             MyBase.New(container)
-        End Sub
-        Protected Overrides Sub HookEvents(ByVal ctl As ComboBox)
-            AddHandler ctl.SelectedIndexChanged, AddressOf OnSelectedIndexChanged
-        End Sub
-        Private Sub OnSelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
-            RaiseEvent SelectedIndexChanged(sender, e)
         End Sub
     End Class
 
