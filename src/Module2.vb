@@ -66,18 +66,21 @@ Module Module2
 
 	' Rafters and battens Text1(41). Form13 frame walls (area 13) and floors (area 12): studs and
 	' joists width x depth per spacing, and the boards by their thickness, all in mm. The belt's
-	' formwork is 40 mm boards on both sides, as the foundation's (Form2.2.vb, row 6).
+	' formwork is 40 mm boards on both sides, as the foundation's (Form2.2.vb, row 6). A mansard
+	' lined with boards (Option1(7)) takes 25 mm boards over its area.
 	Public Sub rpilom()
 		Dim v As Double = T(41)
+		If Form7.Option1(7).Checked Then v = v + T(46) * 0.025
 		If Val(Form13.Text1(5).Text) > 0 Then v = v + Val(Form13.Text1(13).Text) * (Val(Form13.Text1(7).Text) * Val(Form13.Text1(1).Text) / Val(Form13.Text1(5).Text) + Val(Form13.Text1(6).Text) + Val(Form13.Text1(8).Text)) / 1000
 		If Val(Form13.Text1(9).Text) > 0 Then v = v + Val(Form13.Text1(12).Text) * (Val(Form13.Text1(11).Text) * Val(Form13.Text1(10).Text) / Val(Form13.Text1(9).Text) + Val(Form13.Text1(4).Text) + Val(Form13.Text1(0).Text)) / 1000
 		If Ch(42) Then v = v + Val(Form10.Text1(9).Text) * Val(Form10.Text1(10).Text) / 1000 * 2 * 0.04
 		Z(13, v)
 	End Sub
 
-	' No rate of foam per window or door is given anywhere in the code, so none is counted.
+	' One 0.75 l can of foam per window or door block, the blocks counted as the lintels count them
+	' (Form7.4.vb): windows Text1(26) of 2.25 m2, doors Text1(25) of 2 m2.
 	Public Sub pm()
-		Z(4, 0)
+		Z(4, (T(26) / 2.25 + T(25) / 2) * 0.75)
 	End Sub
 
 	' Sand and cement per m3 of mortar as for the foundation's mortar (Form2.2.vb, rows 2 and 3):
@@ -94,13 +97,13 @@ Module Module2
 		Z(7, (Rastvor() + Chist()) * 300 / 1100 * 1000)
 	End Sub
 
-	' No rate of glue per m3 of blocks is given anywhere in the code, so none is counted.
+	' 25 kg of dry glue per m3 of blocks (Form14's wall and partition block volumes).
 	Public Sub gazobetkl()
-		Z(9, 0)
+		Z(9, (Val(Form14.Text36(13).Text) + Val(Form14.Text36(18).Text)) * 25)
 	End Sub
 
 	Public Sub penobetkl()
-		Z(10, 0)
+		Z(10, (Val(Form14.Text36(14).Text) + Val(Form14.Text36(19).Text)) * 25)
 	End Sub
 
 	' Log walls (Form13, diameter D mm) on the external and internal walls.
@@ -158,13 +161,14 @@ Module Module2
 		Z(23, s)
 	End Sub
 
-	' No rate of dry plaster mix or putty mix per m2 is given anywhere in the code, so none is counted.
+	' Finish plaster done with dry mixes (Form11.Check2(5)): 1.5 kg per m2 per mm, 5 mm thick.
+	' Putty: 1.2 kg per m2.
 	Public Sub smesi()
-		Z(30, 0)
+		If Form11.Check2(5).CheckState = System.Windows.Forms.CheckState.Checked Then Z(30, Val(Form11.Text1(0).Text) * 5 * 1.5) Else Z(30, 0)
 	End Sub
 
 	Public Sub shpaklsm()
-		Z(31, 0)
+		Z(31, Val(Form11.Text1(1).Text) * 1.2)
 	End Sub
 
 	' AUTO quantities of the roof, stairs, facade, gas and foam blocks (Form14.Text36), of the interior
@@ -264,9 +268,9 @@ Module Module2
 	End Sub
 
 	' Stairs (Form15): only «Сборные ж/б ступени по метал. косоурам». Flights are 75% of the stair
-	' area and landings 25%. No step size is given anywhere, so the steps are not counted.
+	' area and landings 25%. Each step is as long as the flight width Text1(0), with a 0.3 m tread.
 	Public Sub stupen()
-		Kr(16, 0)
+		If Form15.Option1(3).Checked And Val(Form15.Text1(0).Text) > 0 Then Kr(16, -Int(-0.75 * Val(Form15.Text1(11).Text) / (Val(Form15.Text1(0).Text) * 0.3))) Else Kr(16, 0)
 	End Sub
 
 	Public Sub plitalest()
@@ -274,26 +278,26 @@ Module Module2
 	End Sub
 
 	' Interior finishing (Form11): Check2(n) ticks the finish, Check23(n) is its «Авто» box,
-	' Text1(k) its area. Internal walls and partitions count on both sides.
+	' Text1(k) its area. Partitions count on both sides, internal walls as each help says.
 	Private Sub Ot(ByVal n As Short, ByVal k As Short, ByVal x As Double)
 		If Form11.Check23(n).CheckState = System.Windows.Forms.CheckState.Checked And Form11.Check2(n).CheckState = System.Windows.Forms.CheckState.Checked Then Form11.Text1(k).Text = VB6.Format(x, "0.0#")
 	End Sub
 
-	' Plaster only on slag block, brick and ceramic stone.
-	Private Function Shtuk() As Double
+	' Plaster only on slag block, brick and ceramic stone; the internal walls' area taken k times.
+	Private Function Shtuk(ByVal k As Short) As Double
 		Dim s As Double = 0
 		If Ch(0) Or Ch(1) Or Ch(44) Then s = T(11)
-		If Ch(13) Or Ch(12) Or Ch(7) Then s = s + 2 * T(10)
+		If Ch(13) Or Ch(12) Or Ch(7) Then s = s + k * T(10)
 		If Ch(14) Or Ch(15) Then s = s + 2 * T(9)
 		Return s
 	End Function
 
 	Public Sub shersht()
-		Ot(0, 8, Shtuk())
+		Ot(0, 8, Shtuk(2))
 	End Sub
 
 	Public Sub chissht()
-		Ot(1, 0, Shtuk())
+		Ot(1, 0, Shtuk(1))
 	End Sub
 
 	Public Sub shpakl()

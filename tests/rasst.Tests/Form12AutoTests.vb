@@ -142,4 +142,64 @@ Public Class Form12AutoTests
                 f7.Check2(42).CheckState = CheckState.Unchecked
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub OpeningsBlocksMixesAndBoardLiningFillTheirAutoQuantitiesAndTheReportPricesThem()
+        Run(Sub()
+                Start()
+                Dim f7 = MyProject.Forms.Form7
+                Dim f12 = MyProject.Forms.Form12
+                For Each i As Short In {4, 9, 10, 13, 30, 31}
+                    f12.Check37(i).CheckState = CheckState.Checked
+                Next
+                ' Foam: (90 m2 of windows / 2.25 + 40 m2 of doors / 2) blocks * 0.75 l
+                f7.Text1(26).Text = "90"
+                f7.Text1(25).Text = "40"
+                Assert.Equal("45.0", f12.Text36(4).Text)
+                ' Mansard lined with boards: 100 m2 * 0.025 m3
+                f7.Option1(7).Checked = True
+                f7.Text1(46).Text = "100"
+                Assert.Equal("2.5", f12.Text36(13).Text)
+
+                ' Block glue: 25 kg per m3 of Form14's wall and partition blocks.
+                f7.Command62.PerformClick()
+                f12.Command3.PerformClick()
+                Dim f14 = MyProject.Forms.Form14
+                UI.Activated(f14)
+                f14.Text36(13).Text = "4"
+                f14.Text36(18).Text = "2"
+                f14.Text36(14).Text = "3"
+                f14.Text36(19).Text = "1"
+                Assert.Equal("150.0", f12.Text36(9).Text)
+                Assert.Equal("100.0", f12.Text36(10).Text)
+                f14.Close()
+                f12.Close()
+
+                ' Finish plaster of dry mix: 100 m2 * 5 mm * 1.5 kg; putty mix: 200 m2 * 1.2 kg.
+                f7.Command67.PerformClick()
+                Dim f11 = MyProject.Forms.Form11
+                UI.Activated(f11)
+                f11.Check2(5).CheckState = CheckState.Checked
+                f11.Text1(0).Text = "100"
+                f11.Text1(1).Text = "200"
+                Assert.Equal("750.0", f12.Text36(30).Text)
+                Assert.Equal("240.0", f12.Text36(31).Text)
+                f11.Close()
+
+                f12.Text37(4).Text = "300"
+                f12.Text37(9).Text = "20"
+                f12.Text37(30).Text = "10"
+                f12.Text37(31).Text = "15"
+                UI.Licensed(Sub() f7.Command64.PerformClick())
+                Dim t = MyProject.Forms.Form5.t1.Text
+                Assert.Contains(" Пена монтажная:......45л * 300руб/л = 13500.0руб", t)
+                Assert.Contains(" Клей (сухой) для газобетонных блоков, кг:......150.0кг * 20руб/кг = 3000.0руб", t)
+                Assert.Contains(" Сухая штукатурная смесь:......750.0кг * 10руб/кг = 7500.0руб", t)
+                Assert.Contains(" Сухая смесь для шпаклевания:......240.0кг * 15руб/кг = 3600.0руб", t)
+
+                ' Finish plaster of sand and cement takes no dry mix.
+                f11.Check2(5).CheckState = CheckState.Unchecked
+                Assert.Equal("0.0", f12.Text36(30).Text)
+            End Sub)
+    End Sub
 End Class

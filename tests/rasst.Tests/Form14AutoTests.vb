@@ -64,11 +64,12 @@ Public Class Form14AutoTests
                        f12.Command3.PerformClick()
                        Dim f14 = MyProject.Forms.Form14
                        Activated(f14)
-                       For Each i As Short In New Short() {0, 1, 4, 9, 17, 21}
+                       For Each i As Short In New Short() {0, 1, 4, 9, 16, 17, 21}
                            f14.Check37(i).CheckState = CheckState.Checked
                        Next
                        f14.Check36(25).CheckState = CheckState.Checked
                        f14.Text7(10).Text = "230"
+                       f14.Text7(16).Text = "500"
                        f14.Text39(24).Text = "0"
                        f14.Text39(26).Text = "0"
                        f14.Close()
@@ -90,14 +91,14 @@ Public Class Form14AutoTests
                        Activated(f15)
                        f15.Option1(3).Checked = True
                        f15.Text1(11).Text = "20"
-                       f15.Text1(0).Text = "1.25"
+                       f15.Text1(0).Text = "1.2"
                        f15.Close()
 
-                       ' Interior finishing: rough plaster, putty and framed plasterboard, each on «Авто».
+                       ' Interior finishing: rough and finish plaster, putty and framed plasterboard, each on «Авто».
                        f7.Command67.PerformClick()
                        Dim f11 = MyProject.Forms.Form11
                        Activated(f11)
-                       For Each n As Short In New Short() {0, 2, 4}
+                       For Each n As Short In New Short() {0, 1, 2, 4}
                            f11.Check2(n).CheckState = CheckState.Checked
                            f11.Check23(n).CheckState = CheckState.Checked
                        Next
@@ -112,11 +113,14 @@ Public Class Form14AutoTests
                        Assert.Equal("88.0", f14.Text36(4).Text)
                        ' Metal tiles: (60 + 100) * 1.15
                        Assert.Equal("184.0", f14.Text36(9).Text)
-                       ' Landings: 20 * 0.25
+                       ' Landings: 20 * 0.25; steps: 75% of 20 m2 in 1.2 m x 0.3 m steps, 41.7 rounded up
                        Assert.Equal("5.0", f14.Text36(17).Text)
+                       Assert.Equal("42.0", f14.Text36(16).Text)
                        ' Rough plaster: slag walls 200 + both sides of brick internal walls 2 * 60;
                        ' plasterboard partitions are not plastered
                        Assert.Equal("320.0", f11.Text1(8).Text)
+                       ' Finish plaster: the internal walls once, 200 + 60
+                       Assert.Equal("260.0", f11.Text1(0).Text)
                        ' Putty: 200 + 2 * 60 + 2 * 40
                        Assert.Equal("400.0", f11.Text1(1).Text)
                        ' Framed plasterboard: 200 + 2 * 60, plasterboard partitions left out
@@ -133,6 +137,7 @@ Public Class Form14AutoTests
                        Assert.Contains(" Металлочерепица:......184м2 * 230руб/м2 = 42320.0руб", t)
                        Assert.Contains(" Черновая штукатурка стен:......320м2 * 100руб/м2 = 32000.0руб", t)
                        Assert.Contains(" Зарплата прораба:......30000руб", t)
+                       Assert.Contains(" Сборные ж/б ступени:......42шт * 500руб/шт = 21000.0руб", t)
                        Assert.Contains(" Работа крана:......3ч * 1500руб/ч = 3750.0руб", t)
                        ' Dearer tiles add 184 * 1000 = 184,000 roubles, 184 thousand, to the total.
                        f14.Text7(10).Text = "1230"
