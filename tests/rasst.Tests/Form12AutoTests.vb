@@ -188,12 +188,14 @@ Public Class Form12AutoTests
 
                 f12.Text37(4).Text = "300"
                 f12.Text37(9).Text = "20"
+                f12.Text37(10).Text = "25"
                 f12.Text37(30).Text = "10"
                 f12.Text37(31).Text = "15"
                 UI.Licensed(Sub() f7.Command64.PerformClick())
                 Dim t = MyProject.Forms.Form5.t1.Text
                 Assert.Contains(" Пена монтажная:......45л * 300руб/л = 13500.0руб", t)
                 Assert.Contains(" Клей (сухой) для газобетонных блоков, кг:......150.0кг * 20руб/кг = 3000.0руб", t)
+                Assert.Contains(" Клей (сухой) для пенобетонных блоков:......100.0кг * 25руб/кг = 2500.0руб", t)
                 Assert.Contains(" Сухая штукатурная смесь:......750.0кг * 10руб/кг = 7500.0руб", t)
                 Assert.Contains(" Сухая смесь для шпаклевания:......240.0кг * 15руб/кг = 3600.0руб", t)
 
