@@ -1,8 +1,8 @@
 Imports rasst.My
 
 Public Class Form14AutoTests
-    ' Under Xvfb no window manager activates a shown form, so raise its Activated event, which sets
-    ' the form's "ready" flag as activation does.
+    ' Raises the form's Activated event, which sets its "ready" flag as activation does, also for a
+    ' form that a test uses without showing it.
     Private Shared Sub Activated(ByVal f As Form)
         GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {EventArgs.Empty})
     End Sub
