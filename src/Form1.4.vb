@@ -63,6 +63,7 @@ llll: Call Check12_CheckStateChanged(Check12, New System.EventArgs())
 		Text29.Text = Str(ity) & "  !"
 		
 		Form2.Show()
+		Form2.Activate()
 		While VB.Right(Text29.Text, 2) <> "!!"
 			System.Windows.Forms.Application.DoEvents()
 		End While
