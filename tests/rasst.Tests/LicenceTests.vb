@@ -21,6 +21,9 @@ Public Class LicenceTests
                    Dim f = UI.StartedInDemoMode()
                    Dim shown = MessageBoxes.Answer(Sub() UI.Click(f.m_kl_loc), DialogResult.Yes)
                    Assert.True(f.Frame5.Visible)
+                   ' The keys go to the active window, which Form1 is again only once the window
+                   ' manager takes the focus back from the closed message box.
+                   Assert.True(UI.WaitFor(Function() Form.ActiveForm Is f, 10))
                    f.Text34.Focus()
                    SendKeys.SendWait("4817263")
                    Application.DoEvents()
