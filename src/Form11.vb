@@ -84,19 +84,19 @@ Partial Friend Class Form11
         ' Each area box has an index one below its finish tick, except rough plaster, which uses
         ' Text1(8). Writing "0" here fires Text1_TextChanged, which reruns that finish's
         ' calculation.
-        If Index = 0 And Check2(0).CheckState = System.Windows.Forms.CheckState.Unchecked Then
+        If Index = 0 And Check2(0).CheckState = System.Windows.Forms.CheckState.Unchecked And Text1(8).Text <> "" Then
             Text1(8).Text = "0"
         End If
 		
-		If Index = 1 And Check2(1).CheckState = System.Windows.Forms.CheckState.Unchecked Then 
+		If Index = 1 And Check2(1).CheckState = System.Windows.Forms.CheckState.Unchecked And Text1(0).Text <> "" Then 
 			Text1(0).Text = "0"
 		End If
 		
-		If Index = 2 And Check2(2).CheckState = System.Windows.Forms.CheckState.Unchecked Then 
+		If Index = 2 And Check2(2).CheckState = System.Windows.Forms.CheckState.Unchecked And Text1(1).Text <> "" Then 
 			Text1(1).Text = "0"
 		End If
 		
-		If Index = 3 And Check2(3).CheckState = System.Windows.Forms.CheckState.Unchecked Then 
+		If Index = 3 And Check2(3).CheckState = System.Windows.Forms.CheckState.Unchecked And Text1(2).Text <> "" Then 
 			Text1(2).Text = "0"
 		End If
 		'Гипсокартон на клей
@@ -107,7 +107,7 @@ Partial Friend Class Form11
 		End If
 		
 		
-        If Index = 4 And Check2(4).CheckState = System.Windows.Forms.CheckState.Unchecked Then
+        If Index = 4 And Check2(4).CheckState = System.Windows.Forms.CheckState.Unchecked And Text1(3).Text <> "" Then
             Text1(3).Text = "0"
         End If
 		
@@ -215,8 +215,8 @@ Partial Friend Class Form11
 		If Index = 8 Then
 			' KeyPress fires before the key reaches the box, so Val reads the text as it was
 			' before this keystroke, and the tick lags one key behind. If the tick switches to
-			' unchecked, Check2_CheckStateChanged writes "0" into this box before the key is
-			' inserted.
+			' unchecked while the box is not empty, Check2_CheckStateChanged writes "0" into this
+			' box before the key is inserted.
 			If Val(Text1(8).Text) > 0 Then
 				Check2(0).CheckState = System.Windows.Forms.CheckState.Checked
 			Else

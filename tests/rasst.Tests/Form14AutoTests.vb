@@ -161,10 +161,15 @@ Public Class Form14AutoTests
                        f14.Check37(9).CheckState = CheckState.Unchecked
                        f14.Text36(9).Text = "123"
                        Dim f11 = MyProject.Forms.Form11
-                       Activated(f11)
+                       UI.Opens(f11, f7.Command67)
                        f11.Check2(0).CheckState = CheckState.Checked
                        f11.Check23(0).CheckState = CheckState.Unchecked
-                       f11.Text1(8).Text = "77"
+                       ' Typed into the emptied box, its tick on, as a user types it.
+                       f11.Text1(8).Text = ""
+                       f11.Text1(8).Focus()
+                       SendKeys.SendWait("77")
+                       Application.DoEvents()
+                       f11.Close()
 
                        f7.Text1(44).Text = "90"
                        f7.Text1(11).Text = "250"
