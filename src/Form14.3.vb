@@ -397,7 +397,9 @@ Partial Friend Class Form14
 			' This turns "12,5" into "12.5". Assigning Text re-raises TextChanged, and that pass
 			' finds no comma and stops.
 			ss = VB.Left(ss, a - 1) & "." & VB.Right(ss, Len(ss) - a)
+			Dim caretPos As Integer = Text36.Item(Index).SelectionStart
 			Text36.Item(Index).Text = ss
+			Text36.Item(Index).SelectionStart = caretPos
 		End If
 	End Sub
 	
@@ -410,7 +412,9 @@ Partial Friend Class Form14
 		a = InStr(1, ss, ",", CompareMethod.Text)
 		If a > 0 Then
 			ss = VB.Left(ss, a - 1) & "." & VB.Right(ss, Len(ss) - a)
+			Dim caretPos As Integer = Text39.Item(Index).SelectionStart
 			Text39.Item(Index).Text = ss
+			Text39.Item(Index).SelectionStart = caretPos
 		End If
 	End Sub
 	
@@ -423,7 +427,9 @@ Partial Friend Class Form14
 		a = InStr(1, ss, ",", CompareMethod.Text)
 		If a > 0 Then
 			ss = VB.Left(ss, a - 1) & "." & VB.Right(ss, Len(ss) - a)
+			Dim caretPos As Integer = Text7.Item(Index).SelectionStart
 			Text7.Item(Index).Text = ss
+			Text7.Item(Index).SelectionStart = caretPos
 		End If
 	End Sub
 	

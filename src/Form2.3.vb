@@ -180,7 +180,9 @@ Partial Friend Class Form2
         t = InStr(1, ss, ",", CompareMethod.Text)
         If t > 0 Then
             ss = Microsoft.VisualBasic.Left(ss, t - 1) & "." & Microsoft.VisualBasic.Right(ss, Len(ss) - t)
+            Dim caretPos As Integer = Text36(Index).SelectionStart
             Text36(Index).Text = ss
+            Text36(Index).SelectionStart = caretPos
         End If
     End Sub
 	

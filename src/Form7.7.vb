@@ -417,8 +417,10 @@ Partial Friend Class Form7
 		k1 = InStr(1, ss, ",", CompareMethod.Text)
 		If k1 > 0 Then
 			ss = Strings.Left(ss, k1 - 1) & "." & Strings.Right(ss, Len(ss) - k1)
+			Dim caretPos As Integer = Text1(Index).SelectionStart
 			inx2 = 1
 			Text1(Index).Text = ss
+			Text1(Index).SelectionStart = caretPos
 			inx2 = 0
 		End If
 	End Sub

@@ -65,7 +65,9 @@ Partial Friend Class Form8
 		a = InStr(1, ss, ",", CompareMethod.Text)
 		If a > 0 Then
 			ss = VB.Left(ss, a - 1) & "." & VB.Right(ss, Len(ss) - a)
+			Dim caretPos As Integer = eventSender.SelectionStart
 			eventSender.Text = ss
+			eventSender.SelectionStart = caretPos
 		End If
 	End Sub
 

@@ -142,6 +142,14 @@ Public Class Form1Tests
                    Assert.Equal("2", f2.Text36(1).Text)
                    Assert.Equal("2300", f2.Text36(11).Text)
                    Assert.Equal("2000", f2.Text36(23).Text)
+                   ' A quantity typed with a decimal comma gets a dot, and the digits after it stay in place.
+                   f2.Check36(1).CheckState = CheckState.Unchecked
+                   f2.Text36(1).Focus()
+                   f2.Text36(1).SelectAll()
+                   SendKeys.SendWait("2,5")
+                   Application.DoEvents()
+                   Assert.Equal("2.5", f2.Text36(1).Text)
+                   f2.Check36(1).CheckState = CheckState.Checked
                    f2.Close()
                    Assert.False(f2.Visible)
                    Assert.True(f.Enabled)
