@@ -28,9 +28,9 @@ Partial Friend Class Form1
 
 
     Private Sub Check1_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check1.CheckStateChanged
-        ' The handler acts only while IsInitializing is True; at any other time a change of the
+        ' The handler acts only while IsActivated is True; at any other time a change of the
         ' box returns here with no effect, and every handler below keeps the same rule.
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check1.CheckState = System.Windows.Forms.CheckState.Checked Then
             Frame9.Enabled = True
         Else
@@ -40,7 +40,7 @@ Partial Friend Class Form1
 
 
     Private Sub Check10_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check10.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check10.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text15.ReadOnly = True
             sys9 = sys8
@@ -57,7 +57,7 @@ Partial Friend Class Form1
     End Sub
 
    Private Sub Check11_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check11.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check11.CheckState = System.Windows.Forms.CheckState.Checked Then
 
 
@@ -73,7 +73,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check12_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check12.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check12.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text21.ReadOnly = True
             sys9 = sys8
@@ -85,7 +85,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check13_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check13.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check13.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text20.ReadOnly = True
             sys9 = sys8
@@ -97,7 +97,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check14_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check14.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check14.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text19.ReadOnly = True
             sys9 = sys8
@@ -109,7 +109,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check15_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check15.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check15.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text18.ReadOnly = True
 
@@ -175,7 +175,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check16_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check16.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check16.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text16.ReadOnly = True
 
@@ -196,7 +196,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check17_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check17.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check17.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text17.ReadOnly = True
             sys9 = sys8
@@ -212,7 +212,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check18_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check18.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check18.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text23.ReadOnly = True
             sys9 = sys8
@@ -224,7 +224,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check19_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check19.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check19.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text24.ReadOnly = True
             sys9 = sys8
@@ -237,7 +237,7 @@ Partial Friend Class Form1
 
 
     Private Sub Check2_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check2.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check2.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text6.ReadOnly = True
             sys9 = sys8
@@ -280,7 +280,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check20_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check20.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check20.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text25.ReadOnly = True
             sys9 = sys8
@@ -292,7 +292,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check21_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check21.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check21.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text26.ReadOnly = True
             sys9 = sys8
@@ -304,7 +304,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check22_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check22.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check22.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text27.ReadOnly = True
             sys9 = sys8
@@ -316,7 +316,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check23_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check23.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check23.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text28.ReadOnly = True
             sys9 = sys8
@@ -328,7 +328,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check24_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check24.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check24.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text30.ReadOnly = True
             sys9 = sys8
@@ -343,7 +343,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check25_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check25.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check25.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text31.ReadOnly = True
             If ity = 1 Or ity = 2 Then
@@ -372,7 +372,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check26_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check26.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check26.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text33.ReadOnly = True
 
@@ -402,7 +402,7 @@ Partial Friend Class Form1
 
 
     Private Sub Check29_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check29.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check29.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text9.ReadOnly = True
 
@@ -423,7 +423,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check3_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check3.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check3.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text4.ReadOnly = True
 
@@ -436,7 +436,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check30_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check30.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check30.CheckState = System.Windows.Forms.CheckState.Checked Then
             Combo3.Enabled = False
             ' Only ity 3 and 5 set a value; for other types Combo3 is locked with whatever it
@@ -450,7 +450,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check31_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check31.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check31.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text7.ReadOnly = True
             sys9 = sys8
@@ -462,7 +462,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check32_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check32.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check32.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text8.ReadOnly = True
             ' Rounds Text1 to a whole number; text that Val cannot read gives "0".
@@ -476,7 +476,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check4_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check4.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check4.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text10.ReadOnly = True
             ' Example: Combo3 = 600, Text7 = 3000 gives 0.2826 * 3000 * 60 / 1000 = 50.9, shown as
@@ -490,7 +490,7 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub Check5_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check5.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check5.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text3.ReadOnly = True
 

@@ -6,7 +6,7 @@ Partial Friend Class Form1
 	Inherits System.Windows.Forms.Form
 
 	''' <summary>
-	''' Gate for every change handler below: they act only while IsInitializing is True, so setting
+	''' Gate for every change handler below: they act only while IsActivated is True, so setting
 	''' controls while it is False leaves dependent fields untouched.
 	''' </summary>
 	Dim ity As Short
@@ -15,7 +15,7 @@ Partial Friend Class Form1
 	''' the cascade of check handler calls, so combo events raised meanwhile exit at once.
 	''' </summary>
 	Dim b_combo1 As Boolean
-	Dim IsInitializing As Boolean
+	Dim IsActivated As Boolean
 
 	Public WithEvents Timer10 As System.Windows.Forms.Timer
 	Public WithEvents Timer3 As System.Windows.Forms.Timer
@@ -33,9 +33,9 @@ Partial Friend Class Form1
 	Public WithEvents kl As System.Windows.Forms.Label
 
 	Private Sub Check6_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check6.CheckStateChanged
-		' When IsInitializing is False, the check state still changes but Text11 keeps its
+		' When IsActivated is False, the check state still changes but Text11 keeps its
 		' ReadOnly state and value.
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		If Check6.CheckState = CheckState.Checked Then
 			Text11.ReadOnly = True
 			sys9 = sys8
@@ -49,7 +49,7 @@ Partial Friend Class Form1
 	End Sub
 
 	Private Sub Check7_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check7.CheckStateChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		If Check7.CheckState = CheckState.Checked Then
 			Text12.ReadOnly = True
 			sys9 = sys8
@@ -60,7 +60,7 @@ Partial Friend Class Form1
 	End Sub
 
 	Private Sub Check8_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check8.CheckStateChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		If Check8.CheckState = CheckState.Checked Then
 			Text13.ReadOnly = True
 			sys9 = sys8
@@ -71,7 +71,7 @@ Partial Friend Class Form1
 	End Sub
 
 	Private Sub Check9_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check9.CheckStateChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		If Check9.CheckState = CheckState.Checked Then
 			Text14.ReadOnly = True
 			sys9 = sys8
@@ -84,7 +84,7 @@ Partial Friend Class Form1
 	Private Sub Combo1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo1.TextChanged
 		' Setting SelectedIndex below raises this event and SelectedIndexChanged again. b_combo1
 		' makes those nested calls return early.
-		If Not IsInitializing Or b_combo1 Then Exit Sub
+		If Not IsActivated Or b_combo1 Then Exit Sub
 		' The limit is strict, so 400 itself is accepted. Anything larger, while kl is shown,
 		' snaps back to list item 1 and starts Timer3.
 		If Val(Combo1.Text) > 400 And kl.Visible = True Then
@@ -105,7 +105,7 @@ Partial Friend Class Form1
 	End Sub
 
 	Private Sub Combo1_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo1.SelectedIndexChanged
-		If Not IsInitializing Or b_combo1 Then Exit Sub
+		If Not IsActivated Or b_combo1 Then Exit Sub
 		If Val(Combo1.Text) > 400 And kl.Visible = True Then
 			b_combo1 = True
 			Combo1.SelectedIndex = 1
@@ -122,7 +122,7 @@ Partial Friend Class Form1
 	End Sub
 
 	Private Sub Combo2_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo2.TextChanged
-		If Not IsInitializing Or b_combo1 Then Exit Sub
+		If Not IsActivated Or b_combo1 Then Exit Sub
 		' Same guard as Combo1 with a limit of 500 and a fallback to list item 2.
 		If Val(Combo2.Text) > 500 And kl.Visible = True Then
 			b_combo1 = True
@@ -136,7 +136,7 @@ Partial Friend Class Form1
 	End Sub
 
 	Private Sub Combo2_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo2.SelectedIndexChanged
-		If Not IsInitializing Or b_combo1 Then Exit Sub
+		If Not IsActivated Or b_combo1 Then Exit Sub
 		If Val(Combo2.Text) > 500 And kl.Visible = True Then
 			b_combo1 = True
 			Combo2.SelectedIndex = 2
@@ -151,14 +151,14 @@ Partial Friend Class Form1
 	Private Sub Combo3_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo3.TextChanged
 		' This handler has no b_combo1 guard, so it also runs when the Combo1 or Combo2 handlers
 		' are busy.
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		Check4_CheckStateChanged(Check4, New System.EventArgs())
 		Check5_CheckStateChanged(Check5, New System.EventArgs())
 		sys9 = sys8
 	End Sub
 
 	Private Sub Combo3_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Combo3.SelectedIndexChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		Check4_CheckStateChanged(Check4, New System.EventArgs())
 		Check5_CheckStateChanged(Check5, New System.EventArgs())
 		sys9 = sys8

@@ -88,13 +88,13 @@ Partial Friend Class Form1
 	
 	''' <summary>
 	''' Activated fires every time the form regains focus. kaktiv limits the single-instance check
-	''' to the first activation. IsInitializing is set before that exit, so it is True after every
+	''' to the first activation. IsActivated is set before that exit, so it is True after every
 	''' activation.
 	''' </summary>
 	Private Sub Form1_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
 		
 		
-		IsInitializing = True
+		IsActivated = True
 		
 		If kaktiv = 1 Then Exit Sub
 		' Every running copy must use the same name. If this string changes, copies with the old

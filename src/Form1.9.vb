@@ -147,8 +147,8 @@ err_2:
 		Resume 20
 	End Sub
 	Private Sub Option1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option1.CheckedChanged
-		' Every handler does nothing unless IsInitializing is True.
-		If Not IsInitializing Then Exit Sub
+		' Every handler does nothing unless IsActivated is True.
+		If Not IsActivated Then Exit Sub
 		If eventSender.Checked Then
 			' ity 4 allows only Option2 and ity 3 only Option1. Setting Checked here raises
 			' CheckedChanged again with the corrected choice.
@@ -213,7 +213,7 @@ err_2:
 		End If
 	End Sub
 	Private Sub Option2_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option2.CheckedChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		If eventSender.Checked Then
 			' Option1's handler reads Option1.Checked, so it serves both radio buttons; it acts
 			' only for a checked sender.
@@ -222,7 +222,7 @@ err_2:
 		End If
 	End Sub
 	Private Sub Option3_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option3.CheckedChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		If eventSender.Checked Then
 			Check2_CheckStateChanged(Check2, New System.EventArgs())
 			Check15_CheckStateChanged(Check15, New System.EventArgs())
@@ -230,7 +230,7 @@ err_2:
 		End If
 	End Sub
 	Private Sub Option4_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option4.CheckedChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		If eventSender.Checked Then
 			Check2_CheckStateChanged(Check2, New System.EventArgs())
 			Check15_CheckStateChanged(Check15, New System.EventArgs())
@@ -238,7 +238,7 @@ err_2:
 		End If
 	End Sub
 	Private Sub Text1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text1.TextChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		' While kl is visible, inputs are capped: Text1 at 5, Text2 at 2, Text5 at 10. Each cap
 		' starts Timer3.
 		If Val(Text1.Text) > 5 And kl.Visible Then
@@ -254,7 +254,7 @@ err_2:
 		sys9 = sys8
 	End Sub
 	Private Sub Text2_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text2.TextChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		If Val(Text2.Text) > 2 And kl.Visible Then
 			Text2.Text = Str(2)
 			Timer3.Enabled = True
@@ -266,14 +266,14 @@ err_2:
 		sys9 = sys8
 	End Sub
 	Private Sub Text3_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text3.TextChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		Check6_CheckStateChanged(Check6, New System.EventArgs())
 		Check10_CheckStateChanged(Check10, New System.EventArgs())
 		Check24_CheckStateChanged(Check24, New System.EventArgs())
 		sys9 = sys8
 	End Sub
 	Private Sub Text32_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text32.TextChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		' ity above 2 forbids a cushion, so any positive value is reset to 0. The reset raises
 		' this handler again with 0.
 		If ity > 2 And Val(Text32.Text) > 0 Then
@@ -288,7 +288,7 @@ err_2:
 		Check26_CheckStateChanged(Check26, New System.EventArgs())
 	End Sub
 	Private Sub Text34_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text34.TextChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		' dvv counts text changes. Each change must add exactly one character to the last accepted
 		' value in sys66, or the program ends. With sys66 "AB", the text "ABC" at dvv 3 is
 		' accepted. Pasting, deleting or editing in the middle ends the program.
@@ -327,7 +327,7 @@ err_2:
 		End If
 	End Sub
 	Private Sub Text5_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text5.TextChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		If Val(Text5.Text) > 10 And kl.Visible Then
 			Text5.Text = Str(10)
 			Timer3.Enabled = True
@@ -342,18 +342,18 @@ err_2:
 		Check26_CheckStateChanged(Check26, New System.EventArgs())
 	End Sub
 	Private Sub Text7_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text7.TextChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		Check4_CheckStateChanged(Check4, New System.EventArgs())
 		Check5_CheckStateChanged(Check5, New System.EventArgs())
 		sys9 = sys8
 	End Sub
 	Private Sub Text8_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text8.TextChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		Check15_CheckStateChanged(Check15, New System.EventArgs())
 		sys9 = sys8
 	End Sub
 	Private Sub Text9_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text9.TextChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		Check5_CheckStateChanged(Check5, New System.EventArgs())
 		Check15_CheckStateChanged(Check15, New System.EventArgs())
 		Check16_CheckStateChanged(Check16, New System.EventArgs())

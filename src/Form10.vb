@@ -2,11 +2,11 @@ Option Strict Off
 Option Explicit On
 Partial Friend Class Form10
 	Inherits System.Windows.Forms.Form
-	Dim IsInitializing As Boolean = False
+	Dim IsActivated As Boolean = False
 	Private Sub Check23_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check23.CheckStateChanged
 		' Text edits and the checkbox take effect only after the form has been activated once, so
 		' values set before that are ignored.
-		If Not IsInitializing Then Return
+		If Not IsActivated Then Return
 		' FreeFile returns 2 when file number 1 is open; changes are ignored then.
 		If FreeFile() = 2 Then
 			Exit Sub
@@ -32,13 +32,13 @@ Partial Friend Class Form10
 	End Sub
 	
 	Private Sub Form10_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        Me.IsInitializing = True
+        Me.IsActivated = True
 	End Sub
 	
 	Private Sub Form10_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 	End Sub
 	Private Sub Text1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text1.TextChanged
-		If Not IsInitializing Then Return
+		If Not IsActivated Then Return
 		Dim Index As Short = Text1.GetIndex(eventSender)
 		If FreeFile() = 2 Then
 			Exit Sub

@@ -9,7 +9,7 @@ Partial Friend Class Form11
 	''' This stays False until the first Activated. Every change handler exits until then, so values
 	''' set during designer setup or before the form is first shown trigger no recalculation.
 	''' </summary>
-	Private IsInitializing As Boolean = False
+	Private IsActivated As Boolean = False
 	
 	Private Sub Label10_Click()
 		
@@ -40,7 +40,7 @@ Partial Friend Class Form11
 	End Sub
 	
 	Private Sub Form11_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-		IsInitializing = True
+		IsActivated = True
 	End Sub
 	
 	Private Sub Form11_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -48,7 +48,7 @@ Partial Friend Class Form11
 		
 	End Sub
 	Private Sub Text1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text1.TextChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		
 		Dim Index As Short = Text1.GetIndex(eventSender)
 		' FreeFile returns 2 only while file number 1 is open and 2 is free. Recalculation is
@@ -77,7 +77,7 @@ Partial Friend Class Form11
     End Sub
 	
 	Private Sub Check2_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check2.CheckStateChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		
 		Dim Index As Short = Check2.GetIndex(eventSender)
 		If FreeFile() = 2 Then Exit Sub
@@ -152,7 +152,7 @@ Partial Friend Class Form11
     End Sub
 	
 	Private Sub Check23_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check23.CheckStateChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		
 		Dim Index As Short = Check23.GetIndex(eventSender)
 		If FreeFile() = 2 Then Exit Sub

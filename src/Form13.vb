@@ -9,7 +9,7 @@ Partial Friend Class Form13
 	'------------------------------------------------------------------10.2018
 	'Fm13 ДЕРЕВЯННЫЙ ДОМ
 	'------------------------------------------------------------------10.2018
-	Dim IsInitializing As Boolean = False
+	Dim IsActivated As Boolean = False
 	
 	Private Sub Label43_Click()
 		
@@ -20,7 +20,7 @@ Partial Friend Class Form13
 	End Sub
 	
 	Private Sub Check1_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check1.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If Check1.CheckState = System.Windows.Forms.CheckState.Checked Then
             ' Ticking Auto sets the diameter to 200 and ticks the matching wall type. Check3 does
             ' the same for Text1(2) and Check2(4).
@@ -30,7 +30,7 @@ Partial Friend Class Form13
 	End Sub
 	
 	Private Sub Check2_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check2.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         Dim Index As Short = Check2.GetIndex(eventSender)
         If FreeFile = 2 Then Exit Sub
         ' Unticking a wall type zeroes its diameter and unticks its Auto box. The new text
@@ -50,7 +50,7 @@ Partial Friend Class Form13
 	End Sub
 	
 	Private Sub Check3_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check3.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         If FreeFile = 2 Then Exit Sub
         If Check3.CheckState = System.Windows.Forms.CheckState.Checked Then
             Text1(2).Text = "200"
@@ -59,7 +59,7 @@ Partial Friend Class Form13
 	End Sub
 	
 	Private Sub Check4_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check4.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         Dim Index As Short = Check4.GetIndex(eventSender)
         If FreeFile = 2 Then Exit Sub
         ' Only ticking writes a default; unticking leaves the last value in place. Writing Text1
@@ -122,7 +122,7 @@ Partial Friend Class Form13
 	''' made by InitializeComponent therefore set no defaults and start no recalculation.
 	''' </summary>
 	Private Sub Form13_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-        IsInitializing = True
+        IsActivated = True
 	End Sub
 	
 	Private Sub Form13_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -132,7 +132,7 @@ Partial Friend Class Form13
 
 
     Private Sub Text1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text1.TextChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         Dim Index As Short = Text1.GetIndex(eventSender)
         ' FreeFile returns the lowest unused file number, so this test is true while file number 1
         ' is open and 2 is free. Nothing is recalculated then.

@@ -10,7 +10,7 @@ Partial Friend Class Form14
 	''' is locked; unchecking sets "0" and unlocks it for typing.
 	''' </summary>
 	Private Sub Check36_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check36.CheckStateChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		Dim Index As Short = Check36.GetIndex(eventSender)
 		' FreeFile returns the lowest unused file number, so it is 2 only while file number 1 is
 		' open. Changes made during that time are ignored here and in the other handlers below.
@@ -67,7 +67,7 @@ Partial Friend Class Form14
 	''' 21, 13 and 18, and 14 and 19 share a routine.
 	''' </summary>
 	Private Sub Check37_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check37.CheckStateChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		Dim Index As Short = Check37.GetIndex(eventSender)
 		If FreeFile = 2 Then Exit Sub
 		If Check37.Item(Index).CheckState = System.Windows.Forms.CheckState.Checked Then
@@ -366,7 +366,7 @@ Partial Friend Class Form14
 	''' This runs on every activation, not only the first one.
 	''' </summary>
 	Private Sub Form14_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-		IsInitializing = True
+		IsActivated = True
 	End Sub
 	
 	Private Sub Form14_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -374,7 +374,7 @@ Partial Friend Class Form14
 	End Sub
 	
 	Private Sub Text36_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text36.TextChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		Dim Index As Short = Text36.GetIndex(eventSender)
 		If FreeFile = 2 Then Exit Sub
 		' The recalculations run before the comma is replaced. When a comma is present they run
@@ -404,7 +404,7 @@ Partial Friend Class Form14
 	End Sub
 	
 	Private Sub Text39_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text39.TextChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		Dim Index As Short = Text39.GetIndex(eventSender)
 		If FreeFile = 2 Then Exit Sub
 		ss = Text39.Item(Index).Text
@@ -419,7 +419,7 @@ Partial Friend Class Form14
 	End Sub
 	
 	Private Sub Text7_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text7.TextChanged
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 		Dim Index As Short = Text7.GetIndex(eventSender)
 		If FreeFile = 2 Then Exit Sub
 		ss = Text7.Item(Index).Text

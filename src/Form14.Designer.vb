@@ -4,7 +4,7 @@ Partial Friend Class Form14
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
         MyBase.New()
-        IsInitializing = False
+        IsActivated = False
         InitializeComponent()
     End Sub
 

@@ -18,6 +18,6 @@ Partial Friend Class Form14
 	''' <summary>
 	''' A Boolean field starts False, so any test of this flag sees False until code sets it.
 	''' </summary>
-	Dim IsInitializing As Boolean
+	Dim IsActivated As Boolean
 
 End Class

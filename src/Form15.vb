@@ -7,7 +7,7 @@ Partial Friend Class Form15
 	''' Stays False until the window is first activated, so change events raised while the controls
 	''' are built run no calculations.
 	''' </summary>
-	Dim IsInitializing As Boolean = False
+	Dim IsActivated As Boolean = False
 	
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		MsgBox("Задайте ширину марша (ступени).", MsgBoxStyle.Information + MsgBoxStyle.OKOnly, "Исходные данные")
@@ -18,14 +18,14 @@ Partial Friend Class Form15
 	End Sub
 
     Private Sub Form15_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        IsInitializing = True
+        IsActivated = True
     End Sub
 	
 	Private Sub Form15_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
     End Sub
 
     Private Sub Option1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option1.CheckedChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         ' CheckedChanged fires for both the cleared and the newly checked button; reacting only to
         ' the checked one runs the estimate once per choice.
         If eventSender.Checked Then
@@ -40,7 +40,7 @@ Partial Friend Class Form15
     End Sub
 	
 	Private Sub Text1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text1.TextChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         Dim Index As Short = Text1.GetIndex(eventSender)
         If FreeFile() = 2 Then Exit Sub
         rpilom()

@@ -3,7 +3,7 @@ Partial Class Form16
 #Region "Windows Form Designer generated code "
     <System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
         MyBase.New()
-        IsInitializing = False
+        IsActivated = False
         'This call is required by the Windows Form Designer.
         InitializeComponent()
     End Sub

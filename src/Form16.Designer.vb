@@ -6,5 +6,5 @@ Partial Friend Class Form16
 	Private components As System.ComponentModel.IContainer
 	Public ToolTip1 As System.Windows.Forms.ToolTip
 #End Region
-	Dim IsInitializing As Boolean
+	Dim IsActivated As Boolean
 End Class

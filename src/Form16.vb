@@ -26,7 +26,7 @@ Partial Friend Class Form16
 	End Sub
 
 	Private Sub Form16_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-		IsInitializing = True
+		IsActivated = True
 	End Sub
 
 	Private Sub Form16_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

@@ -4,7 +4,7 @@ Imports Scripting
 Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 Partial Friend Class Form17
 	Inherits System.Windows.Forms.Form
-	Dim IsInitializing As Boolean = False
+	Dim IsActivated As Boolean = False
 	
 	Private Sub Command13_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command13.Click
 		' Passes through Form17_FormClosing, so this normally only hides the window.
@@ -27,7 +27,7 @@ Partial Friend Class Form17
 		MsgBox("На каждые 1000м3 строительного объема надземной части здания", MsgBoxStyle.Information, "Исходные данные")
 	End Sub
 	Private Sub Form17_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-		IsInitializing = True
+		IsActivated = True
 	End Sub
 	
 	Private Sub Form17_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

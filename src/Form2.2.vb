@@ -4,9 +4,9 @@ Partial Friend Class Form2
     Inherits System.Windows.Forms.Form
 
     Private Sub Check36_CheckStateChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles Check36.CheckStateChanged
-        ' The handler does its work only while IsInitializing is True; otherwise it returns and
+        ' The handler does its work only while IsActivated is True; otherwise it returns and
         ' leaves the field as it is.
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         ' One index picks both the tick box and its text box, so Check36 and Text36 must keep the
         ' same index order.
         Dim Index As Short = Check36.GetIndex(eventSender)

@@ -101,11 +101,11 @@ Partial Friend Class Form2
     End Sub
 	
     ''' <summary>
-    ''' Runs on every activation, not only the first. IsInitializing is set here and never cleared,
+    ''' Runs on every activation, not only the first. IsActivated is set here and never cleared,
     ''' so comma conversion in Text36 starts from this point.
     ''' </summary>
     Private Sub Form2_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Activated
-        IsInitializing = True
+        IsActivated = True
         Dim IntindexCounter As Short
         ' Replays the checkbox handler for indexes 0 to 29 so dependent controls match the current
         ' check states. Check36 must hold at least 30 items.
@@ -118,7 +118,7 @@ Partial Friend Class Form2
     End Sub
 	
     ''' <summary>
-    ''' Same refresh as Form2_Activated, but IsInitializing keeps its current value here.
+    ''' Same refresh as Form2_Activated, but IsActivated keeps its current value here.
     ''' </summary>
     Private Sub Form2_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
@@ -169,9 +169,9 @@ Partial Friend Class Form2
     End Sub
 	
     Private Sub Text36_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text36.TextChanged
-        ' Until Form2_Activated has set IsInitializing, typed or loaded commas are left as they
+        ' Until Form2_Activated has set IsActivated, typed or loaded commas are left as they
         ' are.
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         Dim t As Short
         Dim Index As Short = Text36.GetIndex(eventSender)
         ss = Text36(Index).Text

@@ -75,6 +75,6 @@ Partial Friend Class Form2
 	''' already reads False while the designer code sets control values and raises their change
 	''' events.
 	''' </summary>
-	Dim IsInitializing As Boolean = False
+	Dim IsActivated As Boolean = False
 	
 End Class

@@ -5,7 +5,7 @@ Option Explicit On
 Partial Friend Class Form3
 	Inherits System.Windows.Forms.Form
 
-	Private IsInitializing As Boolean = False
+	Private IsActivated As Boolean = False
 	
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		MsgBox("На каждые 50метров длины фундамента или 25 отдельностоящих фундаментов.", MsgBoxStyle.Information, "Исходные данные")
@@ -36,7 +36,7 @@ Partial Friend Class Form3
     ''' never go through comma conversion.
     ''' </summary>
     Private Sub Form3_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-        IsInitializing = True
+        IsActivated = True
     End Sub
 
 
@@ -52,7 +52,7 @@ Partial Friend Class Form3
 
         Dim Index As Short
 
-        If Not IsInitializing Then
+        If Not IsActivated Then
             Exit Sub
         End If
 

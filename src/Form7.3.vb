@@ -17,7 +17,7 @@ Partial Friend Class Form7
 	
 	Private Sub Check1_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check1.CheckStateChanged
 		
-		If Not IsInitializing Then Exit Sub
+		If Not IsActivated Then Exit Sub
 
         ' FreeFile returns the lowest unused file number, so this is skipped when it is 2, meaning
         ' file 1 is open.

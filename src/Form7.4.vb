@@ -10,7 +10,7 @@ Partial Friend Class Form7
 	''' ticked. Every other index returns after its own block.
 	''' </summary>
 	Private Sub Check2_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check2.CheckStateChanged
-        If Not IsInitializing Then Exit Sub
+        If Not IsActivated Then Exit Sub
         Dim Index As Short = Check2.GetIndex(eventSender)
 		Dim rez As Single
 		If FreeFile = 2 Then Exit Sub

@@ -7,7 +7,7 @@ Partial Friend Class Form7
 
 
     Private Sub Check23_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check23.CheckStateChanged
-        If Not IsInitializing Then Return
+        If Not IsActivated Then Return
         ' FreeFile returns the next unused file number, so a result of 2 means file number 1 is
         ' open; the checkbox change is then ignored and Text1(2) keeps its value.
         If FreeFile() = 2 Then Exit Sub
@@ -32,7 +32,7 @@ Partial Friend Class Form7
     End Sub
 
     Private Sub Check3_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Check3.CheckStateChanged
-        If Not IsInitializing Then Return
+        If Not IsActivated Then Return
         ' Checking locks Text1(51) at "17.8"; unchecking resets it to "0" and unlocks it. Any
         ' earlier entry is lost either way.
         If Check3.CheckState = System.Windows.Forms.CheckState.Checked Then

@@ -75,7 +75,7 @@ Partial Friend Class Form7
 
     Private Sub Form7_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' Every activation sets the flag again, including returning from a helper dialog.
-        IsInitializing = True
+        IsActivated = True
     End Sub
 
     Private Sub Form7_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -113,7 +113,7 @@ Partial Friend Class Form7
 	Private Sub Option1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Option1.CheckedChanged
         ' FreeFile returns 2 only when file number 1 is in use. While that file is open, option
         ' changes are ignored.
-        If IsInitializing = False Then Exit Sub
+        If IsActivated = False Then Exit Sub
         ' CheckedChanged fires for both the option losing its check and the one gaining it. Only
         ' the newly checked one is processed.
         If eventSender.Checked Then
@@ -174,7 +174,7 @@ Partial Friend Class Form7
 	End Sub
 	
 	Private Sub Text1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text1.TextChanged
-        If IsInitializing = False Then Exit Sub
+        If IsActivated = False Then Exit Sub
         Dim Index As Short = Text1.GetIndex(eventSender)
         Dim k1 As Short
 		' Same open-file guard as in Option1_CheckedChanged.
@@ -468,7 +468,7 @@ Partial Friend Class Form7
 		End If
 	End Sub
     Private Sub Text2_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text2.TextChanged
-        If IsInitializing = False Then Exit Sub
+        If IsActivated = False Then Exit Sub
         ' Same activation and open-file guards as Text1_TextChanged. Any Text2 change reruns the
         ' wage, power, other-cost and loading calculations.
         If FreeFile() = 2 Then Exit Sub

@@ -46,7 +46,7 @@ Partial Friend Class Form7
 	''' the form is fully set up. A flag like this is the way for those handlers to tell setup from
 	''' user input.
 	''' </summary>
-	Dim IsInitializing As Boolean
+	Dim IsActivated As Boolean
 
 	''' <summary>
 	''' All three variables are Short, not just inx3, because in VB.NET one As clause covers every

@@ -73,9 +73,9 @@ Friend Module UI
     End Function
 
     ' Waits for the window manager's activation of a shown form, which sets the form's
-    ' IsInitializing, the gate of its change handlers.
+    ' IsActivated, the gate of its change handlers.
     Public Sub Activated(ByVal f As Form)
-        Dim gate = f.GetType().GetField("IsInitializing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim gate = f.GetType().GetField("IsActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Assert.True(WaitFor(Function() CBool(gate.GetValue(f)), 10))
     End Sub
 
