@@ -1,6 +1,6 @@
 Imports rasst.My
 
-' Issue 6: Form7's inputs fill Form12's AUTO quantities (Module2), and Command64 prices them.
+' Form7's inputs fill Form12's AUTO quantities (Module2), and Command64 prices them.
 Public Class Form12AutoTests
     ' Form7 shown and ready, every Form7 input and Form11 area at 0, no belt, and every price, rate
     ' and other cost at 0, so that the report holds only what a test sets.
