@@ -22,7 +22,8 @@ Partial Class Form1
         ' The save dialog is pointed at the same file, so a later save defaults to the file just
         ' opened.
         getfileSave.FileName = getfileOpen.FileName
-        On Error GoTo 0
+        ' A file that cannot be opened for reading goes to L1 as a failed read does (see below).
+        On Error GoTo L1
 
         Dim ch As Short
         Dim file1 As String

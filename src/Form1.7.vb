@@ -12,7 +12,8 @@ On Error GoTo L2
         If getfileSave.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         ' The chosen name is copied into the open dialog, and FileName below is read from there.
         getfileOpen.FileName = getfileSave.FileName
-On Error GoTo 0
+' A file that cannot be opened for writing goes to L1 as a failed write does (see below).
+On Error GoTo L1
         Dim i, j, k As Short
         Dim FileName As String = getfileOpen.FileName
         ' An empty name ends the command before the file is opened and before the refresh at L0.
@@ -23,8 +24,8 @@ On Error GoTo 0
         Form7.Label55.Text = "Файл: " + FileName
         sys9 = sys8
         FileOpen(1, FileName, OpenMode.Output)
-        ' These frames are enabled every time a save passes the empty-name check, whether or not
-        ' the writes then succeed.
+        ' These frames are enabled every time the file opens, whether or not the writes then
+        ' succeed.
         Frame9.Enabled = True : Frame10.Enabled = True : Frame11.Enabled = True
         Frame12.Enabled = True : Frame13.Enabled = True
 ' From here any write error jumps to L1, shows a message, closes the file and resumes at L0, so

@@ -21,8 +21,12 @@ Public Class SaveLoadTests
                    UI.Press(f.Command39)
                    Dim total = f.Label43.Text
                    f.getfileSave.FileName = path
+                   ' A file that another program holds open is refused with a message, and the next save still writes.
+                   Using held As New IO.FileStream(path, IO.FileMode.Create, IO.FileAccess.ReadWrite, IO.FileShare.None)
+                       Assert.Contains("Сохранение данных: Ошибка записи файла", MessageBoxes.Answer(Sub() UI.Press(f.Command59)))
+                   End Using
                    MessageBoxes.Answer(Sub() UI.Press(f.Command59))
-                   Assert.True(IO.File.Exists(path))
+                   Assert.True(New IO.FileInfo(path).Length > 0)
 
                    ' Another calculation in its place, in forms as new as a restart gives.
                    MyProject.Forms.Form8 = Nothing
@@ -32,6 +36,10 @@ Public Class SaveLoadTests
                    f.Combo5.SelectedIndex = 0
                    MyProject.Forms.Form7.Text1(11).Text = "0"
                    f.getfileOpen.FileName = path
+                   Using held As New IO.FileStream(path, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None)
+                       Assert.Contains(MessageBoxes.Answer(Sub() UI.Press(f.Command58)), Function(m) m.StartsWith("Сохранение данных: Ошибка чтения файла"))
+                   End Using
+                   Assert.Equal("3", f.Text5.Text)
                    MessageBoxes.Answer(Sub() UI.Press(f.Command58))
 
                    Assert.Equal("8", f.Text5.Text)

@@ -143,6 +143,7 @@ Friend Module MessageBoxes
     Public ReadOnly All As New List(Of String)
     Private ReadOnly shown As New List(Of String)
     Private ReadOnly buttons As New Queue(Of DialogResult)
+    Private pressing As Boolean
 
     Private Function NextButton() As DialogResult
         If buttons.Count = 0 Then Return DialogResult.OK
@@ -160,10 +161,19 @@ Friend Module MessageBoxes
                                              shown.Add(f.Text & ": " & CStr(text.GetValue(f)))
                                              All.Add(shown(shown.Count - 1))
                                              f.DialogResult = NextButton()
-                                         ElseIf f.GetType().Name = "DialogForm" Then
+                                         ElseIf f.GetType().Name = "DialogForm" And Not pressing Then
                                              ' A file dialog: its own Save/Open button takes the file name that the test set before.
+                                             ' The press is posted, so that a later tick answers the prompt it may show (overwrite?).
                                              Dim button = NextButton()
-                                             If button = DialogResult.Cancel Then f.DialogResult = button Else f.AcceptButton.PerformClick()
+                                             If button = DialogResult.Cancel Then
+                                                 f.DialogResult = button
+                                             Else
+                                                 pressing = True
+                                                 f.BeginInvoke(Sub()
+                                                                   f.AcceptButton.PerformClick()
+                                                                   pressing = False
+                                                               End Sub)
+                                             End If
                                          End If
                                      Next
                                  End Sub
